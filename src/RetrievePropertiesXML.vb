@@ -1,0 +1,528 @@
+Imports System.IO
+Imports System.Xml
+Imports System.Windows.Forms
+
+''' <summary>
+''' Reads section, material and bolt tables from XML files under the working directory's XMLDB
+''' folder and fills selection lists from them. A file that is not found shows a message box and
+''' yields an empty list or a default-valued result.
+''' </summary>
+Public Class RetrievePropertiesXML
+	Implements IRetrieveProperties
+	Private SecData As New DataStructures.HProfile
+	Private MatData As New DataStructures.MaterialData
+	Private xmlFName As String = ""
+	''' <summary>
+	''' Captured once, when the object is created. A later change of the process working
+	''' directory does not move where the tables are read from.
+	''' </summary>
+	Private CurDir As String = System.Environment.CurrentDirectory
+
+	''' <summary>
+	''' Maps the database and section-type names to a table name, then looks up one profile. A
+	''' combination with no table assigned still reaches the lookup with an empty table name.
+	''' </summary>
+	Public Function FetchIHSectionData(ByVal SecDatabase As String, ByVal SecType As String, ByVal SecProfile As String) As DataStructures.HProfile Implements IRetrieveProperties.FetchIHSectionData
+		Dim xmlBaseTable As String = ""
+		Dim xmlSubTable As String = ""
+		Dim DBTable As String = ""
+
+		FetchIHSectionData = New DataStructures.HProfile
+
+		Select Case (SecDatabase)
+			Case "Indian"
+				Select Case (SecType)
+					Case "LB Sections"
+					Case "JB Sections"
+					Case "MB Sections"
+					Case "HB Sections"
+					Case "WB Sections"
+				End Select
+
+			Case "European"
+				Select Case (SecType)
+					Case "HD Sections"
+						DBTable = "[EU-HD]"
+					Case "HE Sections"
+						DBTable = "[EU-HE]"
+					Case "HL Sections"
+						DBTable = "[EU-HL]"
+					Case "HP Sections"
+						DBTable = "[EU-HP]"
+					Case "IPE Sections"
+						DBTable = "[EU-IPE]"
+					Case "IPN Sections"
+						DBTable = "[EU-IPN]"
+				End Select
+			Case "American"
+				Select Case (SecType)
+					Case "W Sections"
+						DBTable = "[US-W(M)]"
+					Case "M Sections", "S Sections"
+					Case "HP Sections"
+						DBTable = "[US-HP(M)]"
+				End Select
+
+			Case "British"
+				Select Case (SecType)
+					Case "UB Sections"
+						DBTable = "[UK-UB]"
+					Case "UC Sections"
+						DBTable = "[UK-UC]"
+					Case "UBP Sections"
+						DBTable = "[UK-UBP]"
+				End Select
+
+			Case "Russian"
+				Select Case (SecType)
+					Case "K Sections"
+					Case "SH Sections"
+				End Select
+
+			Case "Chinese"
+				Select Case (SecType)
+					Case "I Sections"
+					Case "H Sections"
+				End Select
+
+		End Select
+
+		' Reassigning the return variable discards the instance created at the start of this
+		' function.
+		FetchIHSectionData = FetchProfileData(SecType, SecProfile, DBTable)
+
+		Return FetchIHSectionData
+
+	End Function
+
+	Public Sub PopulateProfiles(ByVal SecDatabase As String, ByVal SecType As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PopulateProfiles
+		Dim tempxmlTable As String = ""
+		Dim tempxmlSubTable As String = ""
+		Dim DBTable As String = ""
+
+		Select Case (SecDatabase)
+			Case "Indian"
+				DBTable = "[Indian]"
+				Select Case (SecType)
+					Case "LB Sections"
+						tempxmlSubTable = "LB"
+					Case "JB Sections"
+						tempxmlSubTable = "JB"
+					Case "MB Sections"
+						tempxmlSubTable = "MB"
+					Case "HB Sections"
+						tempxmlSubTable = "HB"
+					Case "WB Sections"
+						tempxmlSubTable = "WB"
+				End Select
+
+			Case "European"
+				Select Case (SecType)
+					Case "HD Sections"
+						DBTable = "[EU-HD]"
+						tempxmlSubTable = "HD"
+					Case "HE Sections"
+						DBTable = "[EU-HE]"
+						tempxmlSubTable = "HE"
+					Case "HL Sections"
+						DBTable = "[EU-HL]"
+						tempxmlSubTable = "HL"
+					Case "HP Sections"
+						DBTable = "[EU-HP]"
+						tempxmlSubTable = "HP"
+					Case "IPE Sections"
+						DBTable = "[EU-IPE]"
+						tempxmlSubTable = "IPE"
+					Case "IPN Sections"
+						DBTable = "[EU-IPN]"
+						tempxmlSubTable = "IPN"
+				End Select
+			Case "American"
+				Select Case (SecType)
+					Case "W Sections"
+						DBTable = "[US-W(M)]"
+						tempxmlSubTable = "W"
+					Case "HP Sections"
+						DBTable = "[US-HP(M)]"
+						tempxmlSubTable = "HP"
+					Case "S Sections", "M Sections"
+
+				End Select
+
+			Case "British"
+				Select Case (SecType)
+					Case "UB Sections"
+						DBTable = "[UK-UB]"
+						tempxmlSubTable = "UB"
+					Case "UC Sections"
+						DBTable = "[UK-UC]"
+						tempxmlSubTable = "UC"
+					Case "UBP Sections"
+						DBTable = "[UK-UBP]"
+						tempxmlSubTable = "UBP"
+				End Select
+
+			Case "Russian"
+				Select Case (SecType)
+					Case "K Sections"
+
+					Case "SH Sections"
+
+				End Select
+
+			Case "Chinese"
+				Select Case (SecType)
+					Case "I Sections"
+
+					Case "H Sections"
+
+				End Select
+
+		End Select
+
+		' Clearing first keeps entries from a previously chosen table out of the list. The
+		' first item is selected only when the file produced at least one entry.
+		With CB
+			.Items.Clear()
+			FetchProfileList(DBTable, CB)
+			If .Items.Count > 0 Then .SelectedIndex = 0
+		End With
+		DBTable = Nothing
+	End Sub
+
+	''' <summary>
+	''' Returns default values when no Designation matches SecProfile. The loop does not stop at
+	''' a match, so if a designation appears twice, the later node wins.
+	''' </summary>
+	Private Function FetchProfileData(ByVal SecType As String, ByVal SecProfile As String, ByVal DataTable As String) As DataStructures.HProfile
+		FetchProfileData = New DataStructures.HProfile
+
+		xmlFName = CurDir & "\XMLDB\Sections\" & DataTable & ".cdt"
+
+		If File.Exists(xmlFName) = True Then
+
+			Dim xmlDOC As New XmlDocument()
+			' With no resolver, loading fetches no external resources such as DTDs. A
+			' malformed file still throws from Load, and nothing here catches it.
+			xmlDOC.XmlResolver = Nothing
+			xmlDOC.Load(xmlFName)
+
+			Dim profileNode As XmlNode
+			' This is an absolute path. A file whose root element is not SectionsTable gives
+			' no nodes and so no match.
+			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/SectionsTable/Profile")
+			For Each profileNode In nodes
+				' Every field read below must exist in a matching node. SelectSingleNode
+				' returns Nothing for a missing element, and reading InnerText on it throws.
+				If profileNode.SelectSingleNode("Designation").InnerText.ToString = SecProfile Then
+					FetchProfileData.Designation = profileNode.SelectSingleNode("Designation").InnerText
+					FetchProfileData.Mass = Convert.ToDouble(profileNode.SelectSingleNode("Mass").InnerText)
+					FetchProfileData.MassFPS = Convert.ToDouble(profileNode.SelectSingleNode("Mass-fps").InnerText)
+					FetchProfileData.h = Convert.ToSingle(profileNode.SelectSingleNode("h").InnerText)
+					FetchProfileData.bf = Convert.ToSingle(profileNode.SelectSingleNode("bf").InnerText)
+					FetchProfileData.tw = Convert.ToSingle(profileNode.SelectSingleNode("tw").InnerText)
+					FetchProfileData.tf = Convert.ToSingle(profileNode.SelectSingleNode("tf").InnerText)
+					' The file value is scaled by 100; for example, A = 53.8 gives Ax = 5380.
+					FetchProfileData.Ax = Convert.ToDouble(profileNode.SelectSingleNode("A").InnerText) * 100
+					FetchProfileData.d = Convert.ToSingle(profileNode.SelectSingleNode("d").InnerText)
+					' Derived, not read: h = 300 and d = 248 give k = 26.
+					FetchProfileData.k = (FetchProfileData.h - FetchProfileData.d) / 2
+					' ----------------------------------------------------------------------
+					' This part caters to ensuring that root and toe radii are selected
+					' as per sections
+					' ----------------------------------------------------------------------
+					If SecType = "IPN Sections" Then
+						FetchProfileData.r1 = Convert.ToSingle(profileNode.SelectSingleNode("r1").InnerText)
+						FetchProfileData.r2 = Convert.ToSingle(profileNode.SelectSingleNode("r2").InnerText)
+						FetchProfileData.r = Convert.ToSingle(0)
+						FetchProfileData.hi = Convert.ToSingle(0)
+					Else
+						FetchProfileData.r1 = Convert.ToSingle(0)
+						FetchProfileData.r2 = Convert.ToSingle(0)
+						FetchProfileData.r = Convert.ToSingle(profileNode.SelectSingleNode("r").InnerText)
+						FetchProfileData.hi = Convert.ToSingle(profileNode.SelectSingleNode("hi").InnerText)
+					End If
+					' The file's y axis becomes the x axis of the result and its z axis
+					' becomes y. Inertias are scaled by 10000 (Iy = 8356 gives Ix = 83560000),
+					' section moduli by 1000, and radii of gyration by 10.
+					FetchProfileData.Ix = Convert.ToDouble(profileNode.SelectSingleNode("Iy").InnerText) * 10000
+					FetchProfileData.Iy = Convert.ToDouble(profileNode.SelectSingleNode("Iz").InnerText) * 10000
+					FetchProfileData.Sx = Convert.ToDouble(profileNode.SelectSingleNode("Wely").InnerText) * 1000
+					FetchProfileData.Sy = Convert.ToDouble(profileNode.SelectSingleNode("Welz").InnerText) * 1000
+					FetchProfileData.Zx = Convert.ToDouble(profileNode.SelectSingleNode("Wply").InnerText) * 1000
+					FetchProfileData.Zy = Convert.ToDouble(profileNode.SelectSingleNode("Wplz").InnerText) * 1000
+					FetchProfileData.rx = Convert.ToDouble(profileNode.SelectSingleNode("iSmally").InnerText) * 10
+					FetchProfileData.ry = Convert.ToDouble(profileNode.SelectSingleNode("iSmallz").InnerText) * 10
+				End If
+			Next
+		Else
+			' The caller cannot tell a missing file from a missing designation, because both
+			' give a default profile.
+			MsgBox("Looks like the Database file is missing!. Please ensure the proper database file")
+			FetchProfileData = New DataStructures.HProfile
+		End If
+		' xmlFName is one field shared by every fetch method in this class. It is rebuilt at
+		' the start of each call.
+		xmlFName = Nothing
+
+	End Function
+
+	Private Sub FetchProfileList(ByVal DataTable As String, ByVal CB As ComboBox)
+		xmlFName = CurDir & "\XMLDB\Sections\" & DataTable & ".cdt"
+
+		If File.Exists(xmlFName) Then
+
+			Dim xmlDOC As New XmlDocument()
+			xmlDOC.XmlResolver = Nothing
+			xmlDOC.Load(xmlFName)
+
+			Dim profileNode As XmlNode
+			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/SectionsTable/Profile")
+			For Each profileNode In nodes
+				With CB
+					.Items.Add(profileNode.SelectSingleNode("Designation").InnerText.ToString)
+				End With
+			Next
+		Else
+			MsgBox("Looks like the Database file is missing!. Please ensure the proper database file")
+		End If
+
+	End Sub
+
+	Public Function FetchMaterialProperties(ByVal MaterialDB As String, ByVal MaterialGrade As String) As DataStructures.MaterialData Implements IRetrieveProperties.FetchMaterialProperties
+		Dim EuConvTempxmlTable As String = ""
+		Dim EuConvTempxmlSubTable As String = ""
+		Dim FeConvTempxmlTable As String = ""
+		Dim FeConvTempxmlSubTable As String = ""
+		Dim DBTable As String = ""
+
+		FetchMaterialProperties = New DataStructures.MaterialData
+
+		Select Case (MaterialDB)
+			Case "IS800-2007"
+				DBTable = "[IS800-2007]"
+			Case "IS2062"
+				DBTable = "[IS2062]"
+			Case "EN10025-2-T7"
+				DBTable = "[EN10025-2-T7]"
+			Case "EN10025-2-T8"
+				DBTable = "[EN10025-2-T8]"
+			Case "EN10025-3"
+				DBTable = "[EN10025-3]"
+			Case "EN10025-4"
+				DBTable = "[EN10025-4]"
+			Case "EN10025-5"
+				DBTable = "[EN10025-5]"
+			Case "GBT1591-1994"
+				DBTable = "[GBT1591-1994]"
+			Case "GBT1591-2008"
+				DBTable = "[GBT1591-2008]"
+			Case "ASTM"
+				DBTable = "[ASTM]"
+		End Select
+
+		' The result is also kept in the MatData field, so the returned object and the field
+		' refer to the same value.
+		MatData = FetchMaterialData(MaterialGrade, DBTable)
+
+		Return MatData
+	End Function
+
+	''' <summary>
+	''' With no Classification match, Fu and Fy keep their defaults. With duplicate
+	''' classifications, the last matching node supplies the values.
+	''' </summary>
+	Private Function FetchMaterialData(ByVal MaterialGrade As String, ByVal DataTable As String) As DataStructures.MaterialData
+		FetchMaterialData = New DataStructures.MaterialData
+		xmlFName = CurDir & "\XMLDB\Materials\" & DataTable & ".cdt"
+
+		If File.Exists(xmlFName) = True Then
+
+			Dim xmlDOC As New XmlDocument()
+			xmlDOC.XmlResolver = Nothing
+			xmlDOC.Load(xmlFName)
+
+			Dim materialNode As XmlNode
+			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/MaterialTable/Material")
+			For Each materialNode In nodes
+				If materialNode.SelectSingleNode("Classification").InnerText.ToString = MaterialGrade Then
+					FetchMaterialData.Fu = Convert.ToDouble(materialNode.SelectSingleNode("Fu").InnerText)
+					FetchMaterialData.Fy = Convert.ToDouble(materialNode.SelectSingleNode("Fy").InnerText)
+				End If
+			Next
+		Else
+			MsgBox("Looks like the Database file is missing!. Please ensure the proper database file")
+			FetchMaterialData = New DataStructures.MaterialData
+		End If
+		xmlFName = Nothing
+
+	End Function
+
+
+	Public Sub PoplulateMaterialGrades(ByVal MaterialDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PoplulateMaterialGrades
+		Dim tempxmlTable As String = ""
+		Dim tempxmlSubTable As String = ""
+
+		Select Case (MaterialDB)
+			Case "IS800-2007"
+				tempxmlTable = "[IS800-2007]"
+			Case "IS2062"
+				tempxmlTable = "[IS2062]"
+			Case "EN10025-2-T7"
+				tempxmlTable = "[EN10025-2-T7]"
+			Case "EN10025-2-T8"
+				tempxmlTable = "[EN10025-2-T8]"
+			Case "EN10025-3"
+				tempxmlTable = "[EN10025-3]"
+			Case "EN10025-4"
+				tempxmlTable = "[EN10025-4]"
+			Case "EN10025-5"
+				tempxmlTable = "[EN10025-5]"
+			Case "GBT1591-1994"
+				tempxmlTable = "[GBT1591-1994]"
+			Case "GBT1591-2008"
+				tempxmlTable = "[GBT1591-2008]"
+			Case "ASTM"
+				tempxmlTable = "[ASTM]"
+		End Select
+
+		With CB
+			.Items.Clear()
+			FetchMaterialGradesList(tempxmlTable, CB)
+			' Setting SelectedIndex raises the ComboBox selection-changed event, so handlers
+			' run while the list is filled.
+			If .Items.Count > 0 Then .SelectedIndex = 0
+		End With
+
+	End Sub
+
+	Private Sub FetchMaterialGradesList(ByVal DataTable As String, ByVal CB As ComboBox)
+		xmlFName = CurDir & "\XMLDB\Materials\" & DataTable & ".cdt"
+
+		If File.Exists(xmlFName) Then
+
+			Dim xmlDOC As New XmlDocument()
+			xmlDOC.XmlResolver = Nothing
+			xmlDOC.Load(xmlFName)
+
+			Dim materialNode As XmlNode
+			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/MaterialTable/Material")
+			For Each materialNode In nodes
+				With CB
+					.Items.Add(materialNode.SelectSingleNode("Classification").InnerText.ToString)
+				End With
+			Next
+		Else
+			MsgBox("Looks like the Database file is missing!. Please ensure the proper database file")
+		End If
+
+	End Sub
+
+
+	Public Function FetchBoltsProperties(ByVal BoltDB As String, ByVal BoltGrade As String) As DataStructures.BoltData Implements IRetrieveProperties.FetchBoltsProperties
+		Dim tempxmlTable As String = ""
+		Dim tempxmlSubTable1 As String = ""
+		Dim tempxmlSubTable2 As String = ""
+		Dim DBTable As String = ""
+
+		FetchBoltsProperties = New DataStructures.BoltData
+
+		Select Case (BoltDB)
+			Case "AISC360-05"
+				DBTable = "[AISC360-05]"
+				tempxmlSubTable1 = "Fnt"
+				tempxmlSubTable2 = "Fnv"
+			Case "AISC360-10"
+				DBTable = "[AISC360-10]"
+				tempxmlSubTable1 = "Fnt"
+				tempxmlSubTable2 = "Fnv"
+			Case "AISC360-16"
+				DBTable = "[AISC360-16]"
+				tempxmlSubTable1 = "Fnt"
+				tempxmlSubTable2 = "Fnv"
+		End Select
+
+		' BoltDB is passed on, not only the table name, because the fields read depend on the
+		' database name rather than on the file's contents.
+		FetchBoltsProperties = FetchBoltData(BoltDB, BoltGrade, DBTable)
+
+		Return FetchBoltsProperties
+	End Function
+
+	Private Function FetchBoltData(ByVal BoltDB As String, ByVal BoltGrade As String, ByVal DataTable As String) As DataStructures.BoltData
+		FetchBoltData = New DataStructures.BoltData
+		xmlFName = CurDir & "\XMLDB\Bolts\" & DataTable & ".cdt"
+
+		If File.Exists(xmlFName) Then
+
+			Dim xmlDOC As New XmlDocument()
+			xmlDOC.XmlResolver = Nothing
+			xmlDOC.Load(xmlFName)
+
+			Dim boltNode As XmlNode
+			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/BoltGradesTable/BoltGrade")
+			For Each boltNode In nodes
+				If boltNode.SelectSingleNode("Classification").InnerText.ToString = BoltGrade Then
+					' The AISC names read Fnt and Fnv. Any other name reads Fu and Fy instead,
+					' leaving Fnt and Fnv at their defaults.
+					Select Case (BoltDB)
+						Case "AISC360-05", "AISC360-10", "AISC360-16"
+							FetchBoltData.Fnt = Convert.ToDouble(boltNode.SelectSingleNode("Fnt").InnerText)
+							FetchBoltData.Fnv = Convert.ToDouble(boltNode.SelectSingleNode("Fnv").InnerText)
+						Case Else
+							FetchBoltData.Fu = Convert.ToDouble(boltNode.SelectSingleNode("Fu").InnerText)
+							FetchBoltData.Fy = Convert.ToDouble(boltNode.SelectSingleNode("Fy").InnerText)
+					End Select
+				End If
+			Next
+		Else
+			MsgBox("Looks like the Database file is missing!. Please ensure the proper database file")
+			FetchBoltData = New DataStructures.BoltData
+		End If
+		xmlFName = Nothing
+	End Function
+
+
+	Public Sub PoplulateBoltsGrades(ByVal BoltDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PoplulateBoltsGrades
+		Dim tempxmlTable As String = ""
+		Dim tempxmlSubTable As String = ""
+
+		Select Case (BoltDB)
+			Case "AISC360-05"
+				tempxmlTable = "[AISC360-05]"
+			Case "AISC360-10"
+				tempxmlTable = "[AISC360-10]"
+			Case "AISC360-16"
+				tempxmlTable = "[AISC360-16]"
+		End Select
+
+		With CB
+			.Items.Clear()
+			FetchBoltGradesList(tempxmlTable, CB)
+			If .Items.Count > 0 Then .SelectedIndex = 0
+		End With
+
+	End Sub
+
+	Private Sub FetchBoltGradesList(ByVal DataTable As String, ByVal CB As ComboBox)
+		xmlFName = CurDir & "\XMLDB\Bolts\" & DataTable & ".cdt"
+
+		If File.Exists(xmlFName) Then
+
+			Dim xmlDOC As New XmlDocument()
+			xmlDOC.XmlResolver = Nothing
+			xmlDOC.Load(xmlFName)
+
+			Dim boltNode As XmlNode
+			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/BoltGradesTable/BoltGrade")
+			For Each boltNode In nodes
+				With CB
+					.Items.Add(boltNode.SelectSingleNode("Classification").InnerText.ToString)
+				End With
+			Next
+		Else
+			MsgBox("Looks like the Database file is missing!. Please ensure the proper database file")
+		End If
+
+	End Sub
+End Class
