@@ -2,14 +2,14 @@ Imports ConnectionSuite.DataStructures
 Imports System.Math
 Public Class RetrieveProperties
     Implements IRetrieveProperties
-    Dim SQL As SQLControl
+    Dim SQL As SQLDB2LocalDB
     ''' <summary>
     ''' TableName is a field shared by every method. FetchIHSectionData does not reset it, so a
     ''' SecType with no case here keeps whatever table the previous call left.
     ''' </summary>
     Dim TableName As String = ""
     Public Function FetchIHSectionData(SecDatabase As String, SecType As String, SecProfile As String) As HProfile Implements IRetrieveProperties.FetchIHSectionData
-        SQL = New SQLControl
+        SQL = New SQLDB2LocalDB
         Dim query As String = ""
         Dim SectionData As HProfile = Nothing
         Dim AdditionalInfo As String = ""
@@ -109,7 +109,7 @@ Public Class RetrieveProperties
         Return SectionData
     End Function
     Public Sub PopulateProfiles(SecDatabase As String, SecType As String, CB As ComboBox) Implements IRetrieveProperties.PopulateProfiles
-        SQL = New SQLControl
+        SQL = New SQLDB2LocalDB
         Dim query As String = ""
         Dim condition As String = ""
         Select Case SecDatabase
@@ -200,7 +200,7 @@ Public Class RetrieveProperties
     End Sub
 #Region "Fetching Material Properties"
     Public Function FetchMaterialProperties(MaterialDB As String, MaterialGrade As String) As MaterialData Implements IRetrieveProperties.FetchMaterialProperties
-        SQL = New SQLControl("server=sqlhost.example\SQLEXPRESS;database=Materials;user=appuser;pwd=<password>")
+        SQL = New SQLDB2LocalDB("server=sqlhost.example\SQLEXPRESS;database=Materials;user=appuser;pwd=<password>")
         Dim query As String = ""
         Dim ColumnNames As String
         Dim fu As String = ""
@@ -275,7 +275,7 @@ Public Class RetrieveProperties
         Return MaterialProps
     End Function
     Public Sub PoplulateMaterialGrades(MaterialDB As String, CB As ComboBox) Implements IRetrieveProperties.PoplulateMaterialGrades
-        SQL = New SQLControl("server=sqlhost.example\SQLEXPRESS;database=Materials;user=appuser;pwd=<password>")
+        SQL = New SQLDB2LocalDB("server=sqlhost.example\SQLEXPRESS;database=Materials;user=appuser;pwd=<password>")
         Dim query As String = ""
         TableName = ""
         Select Case MaterialDB
@@ -315,7 +315,7 @@ Public Class RetrieveProperties
     End Sub
 #End Region
     Public Function FetchBoltsProperties(BoltDB As String, BoltGrade As String) As BoltData Implements IRetrieveProperties.FetchBoltsProperties
-        SQL = New SQLControl("server=sqlhost.example\SQLEXPRESS;database=BoltDB;user=appuser;pwd=<password>")
+        SQL = New SQLDB2LocalDB("server=sqlhost.example\SQLEXPRESS;database=BoltDB;user=appuser;pwd=<password>")
 
         Dim query As String = ""
         Dim ColumnNames As String
@@ -362,7 +362,7 @@ Public Class RetrieveProperties
         Return BoltProps
     End Function
     Public Sub PoplulateBoltsGrades(BoltDB As String, CB As ComboBox) Implements IRetrieveProperties.PoplulateBoltsGrades
-        SQL = New SQLControl("server=sqlhost.example\SQLEXPRESS;database=BoltDB;user=appuser;pwd=<password>")
+        SQL = New SQLDB2LocalDB("server=sqlhost.example\SQLEXPRESS;database=BoltDB;user=appuser;pwd=<password>")
         Dim query As String = ""
         TableName = ""
         Select Case BoltDB

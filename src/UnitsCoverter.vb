@@ -64,7 +64,7 @@ Public Class UnitsCoverter
 
 #Region " Kgf System "
 
-                Case DataStructures.UnitSystem.Millimeter_Kilogram
+                Case DataStructures.UnitSystem.KilogramMillimeterSecond
                     '"Millimeter-Kilogram (mm-kg)"
                     .uLength = LengthUnits.millimeter
                     .uForce = ForceUnits.kilogram
@@ -72,27 +72,27 @@ Public Class UnitsCoverter
                     ' Kilogram here is kilogram-force, so the factor is 1/g, about 0.10197 per
                     ' newton.
                     .ufForce = 1 / g
-                Case DataStructures.UnitSystem.Centimeter_Kilogram
+                Case DataStructures.UnitSystem.KilogramCentimeterSecond
                     '"Centimeter-Kilogram (cm-kg)"
                     .uLength = LengthUnits.centimeter
                     .uForce = ForceUnits.kilogram
                     .ufLength = 1.0# / mmPerCm
                     .ufForce = 1 / g
-                Case DataStructures.UnitSystem.Inch_Kilogram
+                Case DataStructures.UnitSystem.KilogramInchSecond
                     '"Inch-Kilogram (in-kg)"
                     .uLength = LengthUnits.inch
                     .uForce = ForceUnits.kilogram
                     ' 254 mm × (1 / 25.4) = 10 in.
                     .ufLength = 1 / mmPerInch
                     .ufForce = 1 / g
-                Case DataStructures.UnitSystem.Foot_Kilogram
+                Case DataStructures.UnitSystem.KilogramFootSecond
                     '"Foot-Kilogram (ft-kg)"
                     .uLength = LengthUnits.foot
                     .uForce = ForceUnits.kilogram
                     ' A foot is 12 × 25.4 = 304.8 mm, so 304.8 mm × this factor = 1 ft.
                     .ufLength = 1 / (inPerFt * mmPerInch)
                     .ufForce = 1 / g
-                Case DataStructures.UnitSystem.Meter_Kilogram
+                Case DataStructures.UnitSystem.KilogramMeterSecond
                     '"Meter-Kilogram (m-kg)"
                     .uLength = LengthUnits.meter
                     .uForce = ForceUnits.kilogram
@@ -103,31 +103,31 @@ Public Class UnitsCoverter
 
 #Region " kN system "
 
-                Case DataStructures.UnitSystem.Millimeter_KiloNewton
+                Case DataStructures.UnitSystem.KiloNewtonMillimeterSecond
                     '"Millimeter-Kilonewton (mm-kN)"
                     .uLength = LengthUnits.millimeter
                     .uForce = ForceUnits.kilonewton
                     .ufLength = 1.0#
                     .ufForce = 1 / 1000.0#
-                Case DataStructures.UnitSystem.Centimeter_KiloNewton
+                Case DataStructures.UnitSystem.KiloNewtonCentimeterSecond
                     '"Centimeter-Kilonewton (cm-kN)"
                     .uLength = LengthUnits.centimeter
                     .uForce = ForceUnits.kilonewton
                     .ufLength = 1.0# / mmPerCm
                     .ufForce = 1 / 1000.0#
-                Case DataStructures.UnitSystem.Inch_KiloNewton
+                Case DataStructures.UnitSystem.KiloNewtonInchSecond
                     '"Inch-Kilonewton (in-kN)"
                     .uLength = LengthUnits.inch
                     .uForce = ForceUnits.kilonewton
                     .ufLength = 1 / mmPerInch
                     .ufForce = 1 / 1000.0#
-                Case DataStructures.UnitSystem.Foot_KiloNewton
+                Case DataStructures.UnitSystem.KiloNewtonFootSecond
                     '"Foot-Kilonewton (ft-kN)"
                     .uLength = LengthUnits.foot
                     .uForce = ForceUnits.kilonewton
                     .ufLength = 1 / (inPerFt * mmPerInch)
                     .ufForce = 1 / 1000.0#
-                Case DataStructures.UnitSystem.Meter_Kilonewton
+                Case DataStructures.UnitSystem.KiloNewtonMeterSecond
                     '"Meter-Kilonewton (m-kN)"
                     .uLength = LengthUnits.meter
                     .uForce = ForceUnits.kilonewton
@@ -138,31 +138,31 @@ Public Class UnitsCoverter
 
 #Region " lb system "
 
-                Case DataStructures.UnitSystem.Millimeter_pound
+                Case DataStructures.UnitSystem.PoundMillimeterSecond
                     '"Millimeter-pound (mm-lb)"
                     .uLength = LengthUnits.millimeter
                     .uForce = ForceUnits.pound
                     .ufLength = 1.0#
                     .ufForce = lbPerN
-                Case DataStructures.UnitSystem.Centimeter_pound
+                Case DataStructures.UnitSystem.PoundCentimeterSecond
                     '"Centimeter-pound (cm-lb)"
                     .uLength = LengthUnits.centimeter
                     .uForce = ForceUnits.pound
                     .ufLength = 1.0# / mmPerCm
                     .ufForce = lbPerN
-                Case DataStructures.UnitSystem.Inch_pound
+                Case DataStructures.UnitSystem.PoundInchSecond
                     '"Inch-pound (in-lb)"
                     .uLength = LengthUnits.inch
                     .uForce = ForceUnits.pound
                     .ufLength = 1 / mmPerInch
                     .ufForce = lbPerN
-                Case DataStructures.UnitSystem.Foot_pound
+                Case DataStructures.UnitSystem.PoundFootSecond
                     '"Foot-pound (ft-lb)"
                     .uLength = LengthUnits.foot
                     .uForce = ForceUnits.pound
                     .ufLength = 1 / (inPerFt * mmPerInch)
                     .ufForce = lbPerN
-                Case DataStructures.UnitSystem.Meter_pound
+                Case DataStructures.UnitSystem.PoundMeterSecond
                     '"Meter-pound (m-lb)"
                     .uLength = LengthUnits.meter
                     .uForce = ForceUnits.pound
@@ -173,32 +173,32 @@ Public Class UnitsCoverter
 
 #Region " kip system "
 
-                Case DataStructures.UnitSystem.Millimeter_Kip
+                Case DataStructures.UnitSystem.KiloPoundMillimeterSecond
                     '"Millimeter-kip (mm-kip)"
                     .uLength = LengthUnits.millimeter
                     .uForce = ForceUnits.kilopound
                     .ufLength = 1.0#
                     ' One extra division by 1000 turns the pound factor into kips.
                     .ufForce = lbPerN / 1000
-                Case DataStructures.UnitSystem.Centimeter_Kip
+                Case DataStructures.UnitSystem.KiloPoundCentimeterSecond
                     '"Centimeter-kip (cm-kip)"
                     .uLength = LengthUnits.centimeter
                     .uForce = ForceUnits.kilopound
                     .ufLength = 1.0# / mmPerCm
                     .ufForce = lbPerN / 1000
-                Case DataStructures.UnitSystem.Inch_Kip
+                Case DataStructures.UnitSystem.KiloPoundInchSecond
                     '"Inch-kip (in-kip)"
                     .uLength = LengthUnits.inch
                     .uForce = ForceUnits.kilopound
                     .ufLength = 1 / mmPerInch
                     .ufForce = lbPerN / 1000
-                Case DataStructures.UnitSystem.Foot_Kip
+                Case DataStructures.UnitSystem.KiloPoundFootSecond
                     '"Foot-kip (ft-kip)"
                     .uLength = LengthUnits.foot
                     .uForce = ForceUnits.kilopound
                     .ufLength = 1 / (inPerFt * mmPerInch)
                     .ufForce = lbPerN / 1000
-                Case DataStructures.UnitSystem.Meter_Kip
+                Case DataStructures.UnitSystem.KiloPoundMeterSecond
                     '"Meter-kip (m-kip)"
                     .uLength = LengthUnits.meter
                     .uForce = ForceUnits.kilopound
@@ -209,31 +209,31 @@ Public Class UnitsCoverter
 
 #Region " Newton system "
 
-                Case DataStructures.UnitSystem.Millimeter_Newton
+                Case DataStructures.UnitSystem.NewtonMillimeterSecond
                     '"Millimeter-Newton (mm-N)"
                     .uLength = LengthUnits.millimeter
                     .uForce = ForceUnits.newton
                     .ufLength = 1.0#
                     .ufForce = 1.0#
-                Case DataStructures.UnitSystem.Centimeter_Newton
+                Case DataStructures.UnitSystem.NewtonCentimeterSecond
                     '"Centimeter-Newton (cm-N)"
                     .uLength = LengthUnits.centimeter
                     .uForce = ForceUnits.newton
                     .ufLength = 1.0# / mmPerCm
                     .ufForce = 1.0#
-                Case DataStructures.UnitSystem.Inch_Newton
+                Case DataStructures.UnitSystem.NewtonInchSecond
                     '"Inch-Newton (in-N)"
                     .uLength = LengthUnits.inch
                     .uForce = ForceUnits.newton
                     .ufLength = 1 / mmPerInch
                     .ufForce = 1.0#
-                Case DataStructures.UnitSystem.Foot_Newton
+                Case DataStructures.UnitSystem.NewtonFootSecond
                     '"Foot-Newton (ft-N)"
                     .uLength = LengthUnits.foot
                     .uForce = ForceUnits.newton
                     .ufLength = 1 / (inPerFt * mmPerInch)
                     .ufForce = 1.0#
-                Case DataStructures.UnitSystem.Meter_Newton
+                Case DataStructures.UnitSystem.NewtonMeterSecond
                     '"Meter-Newton (m-N)"
                     .uLength = LengthUnits.meter
                     .uForce = ForceUnits.newton

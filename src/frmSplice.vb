@@ -4,7 +4,7 @@ Partial Public Class frmSplice
 
     '-------------------------------------------------------------------------------------------------------------'
     'Customers SQL Connection
-    Private SQL As New SQLControl
+    Private SQL As New SQLDB2LocalDB
     'Function Interfaces
     Private ifRP As IRetrieveProperties = New RetrievePropertiesXML
     'LSD = Left Side Data, all the input data for designing
