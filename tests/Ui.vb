@@ -15,7 +15,7 @@ Module Ui
 
     Function OpenSplice() As frmSplice
         Dim main As frmMain = MainWindow()
-        main.mnuSplice.PerformClick()
+        Messages(Sub() main.mnuSplice.PerformClick())
         Return main.MdiChildren.OfType(Of frmSplice)().Last()
     End Function
 
