@@ -1,15 +1,15 @@
 Public Class frmMain
 
-    ' The child's MdiParent is set before Show; frmSplice and frmXMLReport set the same value in
-    ' their Load.
     Private Sub mnuSplice_Click(sender As Object, e As EventArgs) Handles mnuSplice.Click
-        Dim child As New frmSplice
-        child.MdiParent = Me
-        child.Show()
+        ShowChild(New frmSplice)
     End Sub
 
     Private Sub mnuXMLReport_Click(sender As Object, e As EventArgs) Handles mnuXMLReport.Click
-        Dim child As New frmXMLReport
+        ShowChild(New frmXMLReport)
+    End Sub
+
+    ' MdiParent is set before Show; frmSplice and frmXMLReport set the same value in their Load.
+    Private Sub ShowChild(ByVal child As Form)
         child.MdiParent = Me
         child.Show()
     End Sub

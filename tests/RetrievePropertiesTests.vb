@@ -7,10 +7,6 @@ Public Class RetrievePropertiesTests
 
     Private ReadOnly Sql As New RetrieveProperties
 
-    Public Sub New()
-        MainWindow()
-    End Sub
-
     <Fact>
     Public Sub MaterialGradesAndStrengthsComeFromTheServer()
         Dim grades As New ComboBox

@@ -167,7 +167,6 @@ Public Class SpliceFormTests
 
     <Fact>
     Public Sub MissingTableShowsMessageWithEmptyListAndResult()
-        MainWindow()
         Dim xml As New RetrievePropertiesXML
         Dim list As New ComboBox
         Dim result As DataStructures.HProfile
