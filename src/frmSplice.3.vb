@@ -219,8 +219,7 @@ Partial Public Class frmSplice
         txtIFPRSLength.Leave, txtIFPRSWidth.Leave, txtIFPRSThickness.Leave,
         txtIFPLSLength.Leave, txtIFPLSWidth.Leave, txtIFPLSThickness.Leave,
         txtWPRSLength.Leave, txtWPRSHeight.Leave, txtWPRSThickness.Leave,
-        txtOFPLSLength.Leave,
-    txtOutputValue.Leave
+        txtOFPLSLength.Leave
         If sender.Text = "" Or sender.text = "." Then
             MsgBox("Please provide valid input. Input shall not be empty or zero.")
             ' Sends focus back to the box so the bad value is corrected before moving on.

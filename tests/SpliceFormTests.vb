@@ -114,6 +114,9 @@ Public Class SpliceFormTests
         f.cmbOutputUnits.SelectedItem = "Inch"
         f.btnUnitConversionTest.PerformClick()
         Assert.Equal({"200.00 mm", "7.87 in"}, Texts(f.txtInputValue, f.txtOutputValue))
+        Dim leave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.Empty(Messages(Sub() leave.Invoke(f.txtOutputValue, {EventArgs.Empty})))
+        Assert.Equal("7.87 in", f.txtOutputValue.Text)
     End Sub
 
     <Fact>
