@@ -114,8 +114,7 @@ Public Class SpliceFormTests
         f.cmbOutputUnits.SelectedItem = "Inch"
         f.btnUnitConversionTest.PerformClick()
         Assert.Equal({"200.00 mm", "7.87 in"}, Texts(f.txtInputValue, f.txtOutputValue))
-        Dim leave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Assert.Empty(Messages(Sub() leave.Invoke(f.txtOutputValue, {EventArgs.Empty})))
+        Assert.Empty(Messages(Sub() LeaveBox(f.txtOutputValue)))
         Assert.Equal("7.87 in", f.txtOutputValue.Text)
     End Sub
 
@@ -159,11 +158,10 @@ Public Class SpliceFormTests
     <Fact>
     Public Sub EmptyOrZeroIsRefusedOnLeave()
         Dim f As frmSplice = OpenSplice()
-        Dim leave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim shown As New List(Of String)
         For Each value In {"", ".", "0.0", "250"}
             f.txtWPLSThickness.Text = value
-            shown.AddRange(Messages(Sub() leave.Invoke(f.txtWPLSThickness, {EventArgs.Empty})))
+            shown.AddRange(Messages(Sub() LeaveBox(f.txtWPLSThickness)))
         Next
         Assert.Equal(Enumerable.Repeat("Please provide valid input. Input shall not be empty or zero.", 3), shown)
     End Sub

@@ -19,6 +19,11 @@ Module Ui
         Return main.MdiChildren.OfType(Of frmSplice)().Last()
     End Function
 
+    ' Raises Leave on a box, as moving the focus away from it does.
+    Sub LeaveBox(ByVal box As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
     Function Messages(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Dim closer As New Timer With {.Interval = 50}
