@@ -4,8 +4,8 @@ Public Class RetrieveProperties
     Implements IRetrieveProperties
     Dim SQL As SQLDB2LocalDB
     ''' <summary>
-    ''' TableName is a field shared by every method. FetchIHSectionData does not reset it, so a
-    ''' SecType with no case here keeps whatever table the previous call left.
+    ''' TableName is a field shared by every method. Each one empties it first, so a SecType with
+    ''' no case here queries no table, not the one the previous call left.
     ''' </summary>
     Dim TableName As String = ""
     Public Function FetchIHSectionData(SecDatabase As String, SecType As String, SecProfile As String) As HProfile Implements IRetrieveProperties.FetchIHSectionData
@@ -13,8 +13,10 @@ Public Class RetrieveProperties
         Dim query As String = ""
         Dim SectionData As HProfile = Nothing
         Dim AdditionalInfo As String = ""
+        TableName = ""
         Select Case SecDatabase
             Case "Indian"
+                TableName = "[Indian]"
                 Select Case SecType
                     Case "LB Sections", "JB Sections", "MB Sections", "HB Sections", "WB Sections"
                 End Select
@@ -112,6 +114,7 @@ Public Class RetrieveProperties
         SQL = New SQLDB2LocalDB
         Dim query As String = ""
         Dim condition As String = ""
+        TableName = ""
         Select Case SecDatabase
             Case "Indian"
                 TableName = "[Indian]"

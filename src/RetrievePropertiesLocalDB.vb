@@ -41,10 +41,12 @@ Public Class RetrievePropertiesLocalDB
         Dim Query As String = ""
         Dim SelColoumns As String = ""
         Dim SectionProperties As New DataStructures.HProfile
+        TableName = ""
 
         Select Case SecDatabase
 
             Case "Indian"
+                TableName = "[Indian]"
                 Select Case SecType
                     Case "LB Sections"
 
@@ -187,6 +189,7 @@ Public Class RetrievePropertiesLocalDB
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\SectionsDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""
         Dim FetchColoumn As String = ""
+        TableName = ""
 
         Select Case SecDatabase
             Case "Indian"

@@ -31,6 +31,7 @@ Public Class RetrievePropertiesXML
 
 		Select Case (SecDatabase)
 			Case "Indian"
+				DBTable = "[Indian]"
 				Select Case (SecType)
 					Case "LB Sections"
 					Case "JB Sections"
@@ -216,15 +217,15 @@ Public Class RetrievePropertiesXML
 				' returns Nothing for a missing element, and reading InnerText on it throws.
 				If profileNode.SelectSingleNode("Designation").InnerText.ToString = SecProfile Then
 					FetchProfileData.Designation = profileNode.SelectSingleNode("Designation").InnerText
-					FetchProfileData.Mass = Convert.ToDouble(profileNode.SelectSingleNode("Mass").InnerText)
-					FetchProfileData.MassFPS = Convert.ToDouble(profileNode.SelectSingleNode("Mass-fps").InnerText)
-					FetchProfileData.h = Convert.ToSingle(profileNode.SelectSingleNode("h").InnerText)
-					FetchProfileData.bf = Convert.ToSingle(profileNode.SelectSingleNode("bf").InnerText)
-					FetchProfileData.tw = Convert.ToSingle(profileNode.SelectSingleNode("tw").InnerText)
-					FetchProfileData.tf = Convert.ToSingle(profileNode.SelectSingleNode("tf").InnerText)
+					FetchProfileData.Mass = Convert.ToDouble(profileNode.SelectSingleNode("Mass").InnerText, Globalization.CultureInfo.InvariantCulture)
+					FetchProfileData.MassFPS = Convert.ToDouble(profileNode.SelectSingleNode("Mass-fps").InnerText, Globalization.CultureInfo.InvariantCulture)
+					FetchProfileData.h = Convert.ToSingle(profileNode.SelectSingleNode("h").InnerText, Globalization.CultureInfo.InvariantCulture)
+					FetchProfileData.bf = Convert.ToSingle(profileNode.SelectSingleNode("bf").InnerText, Globalization.CultureInfo.InvariantCulture)
+					FetchProfileData.tw = Convert.ToSingle(profileNode.SelectSingleNode("tw").InnerText, Globalization.CultureInfo.InvariantCulture)
+					FetchProfileData.tf = Convert.ToSingle(profileNode.SelectSingleNode("tf").InnerText, Globalization.CultureInfo.InvariantCulture)
 					' The file value is scaled by 100; for example, A = 53.8 gives Ax = 5380.
-					FetchProfileData.Ax = Convert.ToDouble(profileNode.SelectSingleNode("A").InnerText) * 100
-					FetchProfileData.d = Convert.ToSingle(profileNode.SelectSingleNode("d").InnerText)
+					FetchProfileData.Ax = Convert.ToDouble(profileNode.SelectSingleNode("A").InnerText, Globalization.CultureInfo.InvariantCulture) * 100
+					FetchProfileData.d = Convert.ToSingle(profileNode.SelectSingleNode("d").InnerText, Globalization.CultureInfo.InvariantCulture)
 					' Derived, not read: h = 300 and d = 248 give k = 26.
 					FetchProfileData.k = (FetchProfileData.h - FetchProfileData.d) / 2
 					' ----------------------------------------------------------------------
@@ -232,27 +233,27 @@ Public Class RetrievePropertiesXML
 					' as per sections
 					' ----------------------------------------------------------------------
 					If SecType = "IPN Sections" Then
-						FetchProfileData.r1 = Convert.ToSingle(profileNode.SelectSingleNode("r1").InnerText)
-						FetchProfileData.r2 = Convert.ToSingle(profileNode.SelectSingleNode("r2").InnerText)
+						FetchProfileData.r1 = Convert.ToSingle(profileNode.SelectSingleNode("r1").InnerText, Globalization.CultureInfo.InvariantCulture)
+						FetchProfileData.r2 = Convert.ToSingle(profileNode.SelectSingleNode("r2").InnerText, Globalization.CultureInfo.InvariantCulture)
 						FetchProfileData.r = Convert.ToSingle(0)
 						FetchProfileData.hi = Convert.ToSingle(0)
 					Else
 						FetchProfileData.r1 = Convert.ToSingle(0)
 						FetchProfileData.r2 = Convert.ToSingle(0)
-						FetchProfileData.r = Convert.ToSingle(profileNode.SelectSingleNode("r").InnerText)
-						FetchProfileData.hi = Convert.ToSingle(profileNode.SelectSingleNode("hi").InnerText)
+						FetchProfileData.r = Convert.ToSingle(profileNode.SelectSingleNode("r").InnerText, Globalization.CultureInfo.InvariantCulture)
+						FetchProfileData.hi = Convert.ToSingle(profileNode.SelectSingleNode("hi").InnerText, Globalization.CultureInfo.InvariantCulture)
 					End If
 					' The file's y axis becomes the x axis of the result and its z axis
 					' becomes y. Inertias are scaled by 10000 (Iy = 8356 gives Ix = 83560000),
 					' section moduli by 1000, and radii of gyration by 10.
-					FetchProfileData.Ix = Convert.ToDouble(profileNode.SelectSingleNode("Iy").InnerText) * 10000
-					FetchProfileData.Iy = Convert.ToDouble(profileNode.SelectSingleNode("Iz").InnerText) * 10000
-					FetchProfileData.Sx = Convert.ToDouble(profileNode.SelectSingleNode("Wely").InnerText) * 1000
-					FetchProfileData.Sy = Convert.ToDouble(profileNode.SelectSingleNode("Welz").InnerText) * 1000
-					FetchProfileData.Zx = Convert.ToDouble(profileNode.SelectSingleNode("Wply").InnerText) * 1000
-					FetchProfileData.Zy = Convert.ToDouble(profileNode.SelectSingleNode("Wplz").InnerText) * 1000
-					FetchProfileData.rx = Convert.ToDouble(profileNode.SelectSingleNode("iSmally").InnerText) * 10
-					FetchProfileData.ry = Convert.ToDouble(profileNode.SelectSingleNode("iSmallz").InnerText) * 10
+					FetchProfileData.Ix = Convert.ToDouble(profileNode.SelectSingleNode("Iy").InnerText, Globalization.CultureInfo.InvariantCulture) * 10000
+					FetchProfileData.Iy = Convert.ToDouble(profileNode.SelectSingleNode("Iz").InnerText, Globalization.CultureInfo.InvariantCulture) * 10000
+					FetchProfileData.Sx = Convert.ToDouble(profileNode.SelectSingleNode("Wely").InnerText, Globalization.CultureInfo.InvariantCulture) * 1000
+					FetchProfileData.Sy = Convert.ToDouble(profileNode.SelectSingleNode("Welz").InnerText, Globalization.CultureInfo.InvariantCulture) * 1000
+					FetchProfileData.Zx = Convert.ToDouble(profileNode.SelectSingleNode("Wply").InnerText, Globalization.CultureInfo.InvariantCulture) * 1000
+					FetchProfileData.Zy = Convert.ToDouble(profileNode.SelectSingleNode("Wplz").InnerText, Globalization.CultureInfo.InvariantCulture) * 1000
+					FetchProfileData.rx = Convert.ToDouble(profileNode.SelectSingleNode("iSmally").InnerText, Globalization.CultureInfo.InvariantCulture) * 10
+					FetchProfileData.ry = Convert.ToDouble(profileNode.SelectSingleNode("iSmallz").InnerText, Globalization.CultureInfo.InvariantCulture) * 10
 				End If
 			Next
 		Else
@@ -346,8 +347,8 @@ Public Class RetrievePropertiesXML
 			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/MaterialTable/Material")
 			For Each materialNode In nodes
 				If materialNode.SelectSingleNode("Classification").InnerText.ToString = MaterialGrade Then
-					FetchMaterialData.Fu = Convert.ToDouble(materialNode.SelectSingleNode("Fu").InnerText)
-					FetchMaterialData.Fy = Convert.ToDouble(materialNode.SelectSingleNode("Fy").InnerText)
+					FetchMaterialData.Fu = Convert.ToDouble(materialNode.SelectSingleNode("Fu").InnerText, Globalization.CultureInfo.InvariantCulture)
+					FetchMaterialData.Fy = Convert.ToDouble(materialNode.SelectSingleNode("Fy").InnerText, Globalization.CultureInfo.InvariantCulture)
 				End If
 			Next
 		Else
@@ -467,11 +468,11 @@ Public Class RetrievePropertiesXML
 					' leaving Fnt and Fnv at their defaults.
 					Select Case (BoltDB)
 						Case "AISC360-05", "AISC360-10", "AISC360-16"
-							FetchBoltData.Fnt = Convert.ToDouble(boltNode.SelectSingleNode("Fnt").InnerText)
-							FetchBoltData.Fnv = Convert.ToDouble(boltNode.SelectSingleNode("Fnv").InnerText)
+							FetchBoltData.Fnt = Convert.ToDouble(boltNode.SelectSingleNode("Fnt").InnerText, Globalization.CultureInfo.InvariantCulture)
+							FetchBoltData.Fnv = Convert.ToDouble(boltNode.SelectSingleNode("Fnv").InnerText, Globalization.CultureInfo.InvariantCulture)
 						Case Else
-							FetchBoltData.Fu = Convert.ToDouble(boltNode.SelectSingleNode("Fu").InnerText)
-							FetchBoltData.Fy = Convert.ToDouble(boltNode.SelectSingleNode("Fy").InnerText)
+							FetchBoltData.Fu = Convert.ToDouble(boltNode.SelectSingleNode("Fu").InnerText, Globalization.CultureInfo.InvariantCulture)
+							FetchBoltData.Fy = Convert.ToDouble(boltNode.SelectSingleNode("Fy").InnerText, Globalization.CultureInfo.InvariantCulture)
 					End Select
 				End If
 			Next

@@ -47,9 +47,9 @@ Public Class UnitsCoverter
 
     ''' <summary>
     ''' Decimal places kept by the shared length and force lookups; FetchUnitsConversionData applies
-    ''' no rounding.
+    ''' no rounding. Ten keep seven significant digits of the smallest factor, kip's 0.000224809.
     ''' </summary>
-    Const precision As Integer = 5
+    Const precision As Integer = 10
 
 #End Region
 
@@ -273,8 +273,7 @@ Public Class UnitsCoverter
                     .uLength = LengthUnits.meter
                     .ufLength = 1 / mmPerM
             End Select
-            ' With five decimals the foot factor 0.0032808399 becomes 0.00328, so 304.8 mm
-            ' converts to 0.99974 ft rather than 1. The meter factor 0.001 is unchanged.
+            ' The foot factor 0.0032808399 keeps its digits, so 304.8 mm converts to 1 ft.
             .ufLength = Math.Round(.ufLength, precision)
         End With
 
@@ -308,8 +307,7 @@ Public Class UnitsCoverter
                     .uForce = ForceUnits.kilogram
                     .ufForce = 1 / g
             End Select
-            ' With five decimals 1/g becomes 0.10197, and the kip factor 0.00022480895 becomes
-            ' 0.00022, about 2% below the unrounded value.
+            ' With ten decimals 1/g becomes 0.1019716213 and the kip factor 0.000224809.
             .ufForce = Math.Round(.ufForce, precision)
         End With
 

@@ -226,7 +226,7 @@ Partial Public Class frmSplice
                 lblGaugeOuterRowsUnit.Enabled = False
             End If
         End If
-        CopyLeftFPBoltsData()
+        If cbCopyFPLSBolts.Checked Then CopyLeftFPBoltsData()
     End Sub
 
     Private Sub nudFPRSNbr_ValueChanged(sender As Object, e As EventArgs) Handles nudFPRSNbr.ValueChanged
@@ -260,19 +260,19 @@ Partial Public Class frmSplice
         ifRP.PoplulateMaterialGrades(cmbWPMatDB.Text, cmbWPMatGrade)
     End Sub
 
-    'Grade change event updates Fy, Fu values in MatFP class structure
+    'Grade change event updates Fy, Fu values in MatWP class structure
     Private Sub cmbWPMatGrade_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbWPMatGrade.SelectedIndexChanged
-        MatFP = ifRP.FetchMaterialProperties(cmbWPMatDB.Text, cmbWPMatGrade.Text)
+        MatWP = ifRP.FetchMaterialProperties(cmbWPMatDB.Text, cmbWPMatGrade.Text)
         ' Falls back to the text form of the strength when the value is not numeric.
-        If IsNumeric(MatFP.Fy) Then
-            txtWPFy.Text = MatFP.Fy
+        If IsNumeric(MatWP.Fy) Then
+            txtWPFy.Text = MatWP.Fy
         Else
-            txtWPFy.Text = MatFP.strFy
+            txtWPFy.Text = MatWP.strFy
         End If
-        If IsNumeric(MatFP.Fu) Then
-            txtWPFu.Text = MatFP.Fu
+        If IsNumeric(MatWP.Fu) Then
+            txtWPFu.Text = MatWP.Fu
         Else
-            txtWPFu.Text = MatFP.strFu
+            txtWPFu.Text = MatWP.strFu
         End If
     End Sub
 #End Region
@@ -281,7 +281,7 @@ Partial Public Class frmSplice
     ''' <summary>
     ''' Any change to a left outer plate dimension is pushed to the right side when copying is on.
     ''' </summary>
-    Private Sub txtOFPLSLength_TextChanged(sender As Object, e As EventArgs) Handles txtOFPLSLength.TextChanged, txtOFPLSWidth.TextChanged, txtOFPLSThickness.TextChanged, txtOutputValue.TextChanged
+    Private Sub txtOFPLSLength_TextChanged(sender As Object, e As EventArgs) Handles txtOFPLSLength.TextChanged, txtOFPLSWidth.TextChanged, txtOFPLSThickness.TextChanged
         CopyLeftOFPData()
     End Sub
 
@@ -330,8 +330,7 @@ Partial Public Class frmSplice
                 End If
             Else
                 ' Setting Checked back to True re-enters this handler on the enabled branch, which
-                ' clears the three left-side plate boxes through TogglePlateControls, so values
-                ' typed before the attempted uncheck are lost.
+                ' re-enables the three left-side plate boxes and keeps their values.
                 cbConsiderOuterFlangePlates.Checked = True
             End If
         End If
@@ -360,8 +359,8 @@ Partial Public Class frmSplice
                     gbFPMatProps.Enabled = False
                 End If
             Else
-                ' Re-checking re-enters this handler on the enabled branch, which clears the inner
-                ' plate left-side boxes as it re-enables them.
+                ' Re-checking re-enters this handler on the enabled branch, which re-enables the
+                ' inner plate left-side boxes.
                 cbConsiderInnerFlangePlates.Checked = True
             End If
         End If
@@ -386,8 +385,8 @@ Partial Public Class frmSplice
                 cmbWPMatDB.Enabled = False
                 cmbWPMatGrade.Enabled = False
             Else
-                ' Re-checking re-enters this handler on the enabled branch, which clears the web
-                ' plate left-side boxes as it re-enables them.
+                ' Re-checking re-enters this handler on the enabled branch, which re-enables the
+                ' web plate left-side boxes.
                 cbConsiderWebPlates.Checked = True
             End If
         End If
@@ -413,20 +412,20 @@ Partial Public Class frmSplice
     End Function
 
     ''' <summary>
-    ''' Text is cleared whether enabling or disabling. Clearing raises TextChanged, which in turn
-    ''' re-runs the left-to-right copy for plates wired to it.
+    ''' Text is cleared on disabling only. Clearing raises TextChanged, which in turn re-runs the
+    ''' left-to-right copy for plates wired to it.
     ''' </summary>
     Private Sub TogglePlateControls(ByVal Toggle As Boolean, ByVal tbL As System.Windows.Forms.TextBox, ByVal tbW As System.Windows.Forms.TextBox, ByVal tbT As System.Windows.Forms.TextBox)
         With tbL
-            .Clear()
+            If Not Toggle Then .Clear()
             .Enabled = Toggle
         End With
         With tbW
-            .Clear()
+            If Not Toggle Then .Clear()
             .Enabled = Toggle
         End With
         With tbT
-            .Clear()
+            If Not Toggle Then .Clear()
             .Enabled = Toggle
         End With
     End Sub

@@ -288,14 +288,14 @@ Partial Public Class frmSplice
     End Sub
 
     ''' <summary>
-    ''' Pushes each listed left change to the right side. With the copy box unchecked, this takes
-    ''' the else branch, which clears the right-side distances each time.
+    ''' Pushes each listed left change to the right side while the copy box is checked; unchecked,
+    ''' the right side keeps what was typed there.
     ''' </summary>
     Private Sub FPLSDataChanged(sender As Object, e As EventArgs) Handles cmbFPLSShearPlane.SelectedIndexChanged, cmbFPLSCounterSunk.SelectedIndexChanged, _
         cmbFPLSBoltDia.SelectedIndexChanged, nudFPLSNbc.ValueChanged, txtFPLSEdgeDistance.TextChanged, txtFPLSEndDistance.TextChanged, _
         txtFPLSGaugeInner.TextChanged, txtFPLSGaugeOuter.TextChanged, txtFPLSPitch.TextChanged, cmbFPLSBoltGrade.SelectedIndexChanged, cmbFPLSBoltDB.SelectedIndexChanged
 
-        CopyLeftFPBoltsData()
+        If cbCopyFPLSBolts.Checked Then CopyLeftFPBoltsData()
     End Sub
 
     ''' <summary>
@@ -305,7 +305,7 @@ Partial Public Class frmSplice
         txtWPLSEndDistance.TextChanged, txtWPLSEdgeDistance.TextChanged, cmbWPLSCounterSunk.SelectedIndexChanged, cmbWPLSShearPlane.SelectedIndexChanged, _
         nudWPLSNbr.ValueChanged, nudWPLSNbc.ValueChanged, cmbWPLSBoltGrade.SelectedIndexChanged, cmbWPLSBoltDB.SelectedIndexChanged
 
-        CopyLeftWPBoltsData()
+        If cbCopyWPLSBolts.Checked Then CopyLeftWPBoltsData()
     End Sub
 
 #Region "Units"

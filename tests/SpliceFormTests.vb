@@ -21,6 +21,16 @@ Public Class SpliceFormTests
         Assert.Equal({"300", "150", "10.7", "7.1", "15", "25.7", "83570000", "6039000", "557100", "80500"},
                      Texts(f.txtLSOverallDepth, f.txtLSFlangeWidth, f.txtLSFlangeThickness, f.txtLSWebThickness, f.txtLSRootRadius, f.txtLSk,
                            f.txtLSMajorInertia, f.txtLSMinorInertia, f.txtLSMajorModulus, f.txtLSMinorModulus))
+
+        ' The tables write decimals with a dot, whatever the culture.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            f.cmbLSSecProfiles.SelectedItem = "IPE 200"
+            Assert.Equal({"8,5", "5,6"}, Texts(f.txtLSFlangeThickness, f.txtLSWebThickness))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -85,10 +95,11 @@ Public Class SpliceFormTests
                      Texts(f.txtFPLSFnv, f.txtFPLSFnt, f.cmbFPRSBoltDia, f.txtFPRSPitch, f.cmbFPRSBoltGrade, f.txtFPRSFnv, f.txtFPRSFnt))
 
         f.cbCopyWPLSBolts.Checked = False
+        f.txtWPRSPitch.Text = "65"
         f.cmbWPLSBoltGrade.SelectedItem = "A490-N"
         f.cmbWPRSBoltDB.SelectedItem = "AISC360-05"
         f.cmbWPRSBoltGrade.SelectedItem = "A325-N"
-        Assert.Equal({"457", "780", "330", "620"}, Texts(f.txtWPLSFnv, f.txtWPLSFnt, f.txtWPRSFnv, f.txtWPRSFnt))
+        Assert.Equal({"457", "780", "330", "620", "65"}, Texts(f.txtWPLSFnv, f.txtWPLSFnt, f.txtWPRSFnv, f.txtWPRSFnt, f.txtWPRSPitch))
     End Sub
 
     <Fact>
@@ -112,8 +123,10 @@ Public Class SpliceFormTests
         Dim f As frmSplice = OpenSplice()
         Pick(f.cmbLSSecDatabase, f.cmbLSSecType, f.cmbLSSecProfiles, {"European", "IPE Sections", "IPE 200"})
         f.cmbOutputUnits.SelectedItem = "Inch"
+        f.cbOFPCopyLS.Checked = False
+        f.txtOFPRSLength.Text = "300"
         f.btnUnitConversionTest.PerformClick()
-        Assert.Equal({"200.00 mm", "7.87 in"}, Texts(f.txtInputValue, f.txtOutputValue))
+        Assert.Equal({"200.00 mm", "7.87 in", "300"}, Texts(f.txtInputValue, f.txtOutputValue, f.txtOFPRSLength))
         Assert.Empty(Messages(Sub() LeaveBox(f.txtOutputValue)))
         Assert.Equal("7.87 in", f.txtOutputValue.Text)
     End Sub
@@ -150,7 +163,10 @@ Public Class SpliceFormTests
 
         f.cbCopyFPLSBolts.Checked = False
         Assert.True(f.txtFPRSGaugeOuter.Enabled)
+        f.txtFPRSPitch.Text = "60"
+        f.txtFPLSPitch.Text = "75"
         f.nudFPLSNbr.Value = 2
+        Assert.Equal("60", f.txtFPRSPitch.Text)
         Assert.False(f.txtFPLSGaugeOuter.Enabled)
         Assert.True(f.lblGaugeOuterRows.Enabled)
     End Sub
