@@ -226,7 +226,7 @@ Partial Public Class frmSplice
                 lblGaugeOuterRowsUnit.Enabled = False
             End If
         End If
-        If cbCopyFPLSBolts.Checked Then CopyLeftFPBoltsData()
+        FPLSDataChanged(sender, e)
     End Sub
 
     Private Sub nudFPRSNbr_ValueChanged(sender As Object, e As EventArgs) Handles nudFPRSNbr.ValueChanged
