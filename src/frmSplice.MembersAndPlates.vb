@@ -129,7 +129,7 @@ Partial Public Class frmSplice
         CopyLeftMaterialData()
     End Sub
 
-    Private Sub cbFPCopyLSBolts_CheckedChanged(sender As Object, e As EventArgs) Handles cbCopyFPLSBolts.CheckedChanged
+    Private Sub cbCopyFPLSBolts_CheckedChanged(sender As Object, e As EventArgs) Handles cbCopyFPLSBolts.CheckedChanged
         CopyLeftFPBoltsData()
         ' Both column handlers are re-run so the gauge boxes and shared labels match the new copy
         ' mode straight away.
@@ -191,7 +191,7 @@ Partial Public Class frmSplice
     End Sub
 
     'Grade change event updates Fy, Fu values in MatFP class structure
-    Private Sub cmbFPLSMatGrade_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFPMatGrade.SelectedIndexChanged
+    Private Sub cmbFPMatGrade_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFPMatGrade.SelectedIndexChanged
         MatFP = ifRP.FetchMaterialProperties(cmbFPMatDB.Text, cmbFPMatGrade.Text)
         ' Falls back to the text form of the strength when the value is not numeric.
         If IsNumeric(MatFP.Fy) Then
@@ -304,7 +304,7 @@ Partial Public Class frmSplice
 #End Region
 
 #Region "FP & WP Selection Change Handlers"
-    Private Sub cbOuterFlangePlates_CheckedChanged(sender As Object, e As EventArgs) Handles cbConsiderOuterFlangePlates.CheckedChanged
+    Private Sub cbConsiderOuterFlangePlates_CheckedChanged(sender As Object, e As EventArgs) Handles cbConsiderOuterFlangePlates.CheckedChanged
         If cbConsiderOuterFlangePlates.Checked = True Then
             TogglePlateControls(True, txtOFPLSLength, txtOFPLSWidth, txtOFPLSThickness)
             gbOFPLeftSection.Enabled = True
@@ -336,7 +336,7 @@ Partial Public Class frmSplice
         End If
     End Sub
 
-    Private Sub cbInnerFlangePlates_CheckedChanged(sender As Object, e As EventArgs) Handles cbConsiderInnerFlangePlates.CheckedChanged
+    Private Sub cbConsiderInnerFlangePlates_CheckedChanged(sender As Object, e As EventArgs) Handles cbConsiderInnerFlangePlates.CheckedChanged
         If cbConsiderInnerFlangePlates.Checked = True Then
             TogglePlateControls(True, txtIFPLSLength, txtIFPLSWidth, txtIFPLSThickness)
             gbIFPLeftSection.Enabled = True
