@@ -8,9 +8,9 @@ Public Interface IRetrieveProperties
     Sub PopulateProfiles(ByVal SecDatabase As String, ByVal SecType As String, ByVal CB As ComboBox)
 
     Function FetchMaterialProperties(ByVal MaterialDB As String, ByVal MaterialGrade As String) As Global.ConnectionSuite.DataStructures.MaterialData
-    Sub PoplulateMaterialGrades(ByVal MaterialDB As String, ByVal CB As Windows.Forms.ComboBox)
+    Sub PopulateMaterialGrades(ByVal MaterialDB As String, ByVal CB As Windows.Forms.ComboBox)
 
     Function FetchBoltsProperties(ByVal BoltDB As String, ByVal BoltGrade As String) As Global.ConnectionSuite.DataStructures.BoltData
-    Sub PoplulateBoltsGrades(ByVal BoltDB As String, ByVal CB As Windows.Forms.ComboBox)
+    Sub PopulateBoltsGrades(ByVal BoltDB As String, ByVal CB As Windows.Forms.ComboBox)
 
 End Interface

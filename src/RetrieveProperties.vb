@@ -277,7 +277,7 @@ Public Class RetrieveProperties
         End If
         Return MaterialProps
     End Function
-    Public Sub PoplulateMaterialGrades(MaterialDB As String, CB As ComboBox) Implements IRetrieveProperties.PoplulateMaterialGrades
+    Public Sub PopulateMaterialGrades(MaterialDB As String, CB As ComboBox) Implements IRetrieveProperties.PopulateMaterialGrades
         SQL = New SQLDB2LocalDB("server=sqlhost.example\SQLEXPRESS;database=Materials;user=appuser;pwd=<password>")
         Dim query As String = ""
         TableName = ""
@@ -364,7 +364,7 @@ Public Class RetrieveProperties
         End Select
         Return BoltProps
     End Function
-    Public Sub PoplulateBoltsGrades(BoltDB As String, CB As ComboBox) Implements IRetrieveProperties.PoplulateBoltsGrades
+    Public Sub PopulateBoltsGrades(BoltDB As String, CB As ComboBox) Implements IRetrieveProperties.PopulateBoltsGrades
         SQL = New SQLDB2LocalDB("server=sqlhost.example\SQLEXPRESS;database=BoltDB;user=appuser;pwd=<password>")
         Dim query As String = ""
         TableName = ""

@@ -411,9 +411,9 @@ Public Class RetrievePropertiesLocalDB
     ''' <param name="MaterialDB"></param>
     ''' <param name="CB"></param>
     ''' <remarks></remarks>
-    Public Sub PoplulateMaterialGrades(ByVal MaterialDB As String,
+    Public Sub PopulateMaterialGrades(ByVal MaterialDB As String,
                                        ByVal CB As System.Windows.Forms.ComboBox) _
-                                            Implements IRetrieveProperties.PoplulateMaterialGrades
+                                            Implements IRetrieveProperties.PopulateMaterialGrades
 
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\MaterialsDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""
@@ -522,8 +522,8 @@ Public Class RetrievePropertiesLocalDB
     ''' <param name="BoltDB"></param>
     ''' <param name="CB"></param>
     ''' <remarks></remarks>
-    Public Sub PoplulateBoltsGrades(ByVal BoltDB As String, ByVal CB As System.Windows.Forms.ComboBox) _
-                                        Implements IRetrieveProperties.PoplulateBoltsGrades
+    Public Sub PopulateBoltsGrades(ByVal BoltDB As String, ByVal CB As System.Windows.Forms.ComboBox) _
+                                        Implements IRetrieveProperties.PopulateBoltsGrades
 
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\BoltDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""

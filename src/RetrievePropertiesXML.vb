@@ -360,7 +360,7 @@ Public Class RetrievePropertiesXML
 	End Function
 
 
-	Public Sub PoplulateMaterialGrades(ByVal MaterialDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PoplulateMaterialGrades
+	Public Sub PopulateMaterialGrades(ByVal MaterialDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PopulateMaterialGrades
 		Dim tempxmlTable As String = ""
 		Dim tempxmlSubTable As String = ""
 
@@ -484,7 +484,7 @@ Public Class RetrievePropertiesXML
 	End Function
 
 
-	Public Sub PoplulateBoltsGrades(ByVal BoltDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PoplulateBoltsGrades
+	Public Sub PopulateBoltsGrades(ByVal BoltDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PopulateBoltsGrades
 		Dim tempxmlTable As String = ""
 		Dim tempxmlSubTable As String = ""
 

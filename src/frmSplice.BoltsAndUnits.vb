@@ -99,7 +99,7 @@ Partial Public Class frmSplice
             cmbFPRSBoltDB.Enabled = True
             If cmbFPRSBoltDB.SelectedItem = "" Then FetchBoltMaterialDB(cmbFPRSBoltDB)
             cmbFPRSBoltGrade.Enabled = True
-            If cmbFPRSBoltGrade.SelectedItem = "" Then ifRP.PoplulateBoltsGrades(cmbFPRSBoltDB.Text, cmbFPRSBoltGrade)
+            If cmbFPRSBoltGrade.SelectedItem = "" Then ifRP.PopulateBoltsGrades(cmbFPRSBoltDB.Text, cmbFPRSBoltGrade)
         End If
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class frmSplice
             cmbWPRSBoltDB.Enabled = True
             If cmbWPRSBoltDB.SelectedItem = "" Then FetchBoltMaterialDB(cmbWPRSBoltDB)
             cmbWPRSBoltGrade.Enabled = True
-            If cmbWPRSBoltGrade.SelectedItem = "" Then ifRP.PoplulateBoltsGrades(cmbWPRSBoltDB.Text, cmbWPRSBoltGrade)
+            If cmbWPRSBoltGrade.SelectedItem = "" Then ifRP.PopulateBoltsGrades(cmbWPRSBoltDB.Text, cmbWPRSBoltGrade)
         End If
     End Sub
 
@@ -236,7 +236,7 @@ Partial Public Class frmSplice
     ''' FetchFPLSBoltData.
     ''' </summary>
     Private Sub PopulateFPLSBoltGrades() Handles cmbFPLSBoltDB.SelectedIndexChanged
-        ifRP.PoplulateBoltsGrades(cmbFPLSBoltDB.Text, cmbFPLSBoltGrade)
+        ifRP.PopulateBoltsGrades(cmbFPLSBoltDB.Text, cmbFPLSBoltGrade)
     End Sub
     ''' <summary>
     ''' Reads the strengths for the current DB and grade, stores them in BoltFPLS and shows them.
@@ -261,11 +261,11 @@ Partial Public Class frmSplice
 
 
     Private Sub PopulateFPRSBoltGrades() Handles cmbFPRSBoltDB.SelectedIndexChanged
-        ifRP.PoplulateBoltsGrades(cmbFPRSBoltDB.Text, cmbFPRSBoltGrade)
+        ifRP.PopulateBoltsGrades(cmbFPRSBoltDB.Text, cmbFPRSBoltGrade)
     End Sub
 
     Private Sub PopulateWPLSBoltGrades() Handles cmbWPLSBoltDB.SelectedIndexChanged
-        ifRP.PoplulateBoltsGrades(cmbWPLSBoltDB.Text, cmbWPLSBoltGrade)
+        ifRP.PopulateBoltsGrades(cmbWPLSBoltDB.Text, cmbWPLSBoltGrade)
     End Sub
 
     Private Sub FetchWPLSBoltData() Handles cmbWPLSBoltGrade.SelectedIndexChanged
@@ -283,7 +283,7 @@ Partial Public Class frmSplice
     End Sub
 
     Private Sub PopulateWPRSBoltGrades() Handles cmbWPRSBoltDB.SelectedIndexChanged
-        ifRP.PoplulateBoltsGrades(cmbWPRSBoltDB.Text, cmbWPRSBoltGrade)
+        ifRP.PopulateBoltsGrades(cmbWPRSBoltDB.Text, cmbWPRSBoltGrade)
 
     End Sub
 

@@ -144,7 +144,7 @@ Partial Public Class frmSplice
 
 #Region "Material Database & Grade Change Handlers"
     Private Sub cmbLSMatDatabase_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbLSMatDatabase.SelectedIndexChanged
-        ifRP.PoplulateMaterialGrades(cmbLSMatDatabase.Text, cmbLSMatGrade)
+        ifRP.PopulateMaterialGrades(cmbLSMatDatabase.Text, cmbLSMatGrade)
     End Sub
 
     'Grade change event updates Fy, Fu values in MatLS class structure
@@ -167,7 +167,7 @@ Partial Public Class frmSplice
     End Sub
 
     Private Sub cmbRSMatDatabase_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRSMatDatabase.SelectedIndexChanged
-        ifRP.PoplulateMaterialGrades(cmbRSMatDatabase.Text, cmbRSMatGrade)
+        ifRP.PopulateMaterialGrades(cmbRSMatDatabase.Text, cmbRSMatGrade)
     End Sub
 
     'Grade change event updates Fy, Fu values in MatRS class structure
@@ -187,7 +187,7 @@ Partial Public Class frmSplice
     End Sub
 
     Private Sub cmbFPMatDB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFPMatDB.SelectedIndexChanged
-        ifRP.PoplulateMaterialGrades(cmbFPMatDB.Text, cmbFPMatGrade)
+        ifRP.PopulateMaterialGrades(cmbFPMatDB.Text, cmbFPMatGrade)
     End Sub
 
     'Grade change event updates Fy, Fu values in MatFP class structure
@@ -257,7 +257,7 @@ Partial Public Class frmSplice
 
 #Region "Web Plates LS & RS Material Grade Change Handlers"
     Private Sub cmbWPMatDB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbWPMatDB.SelectedIndexChanged
-        ifRP.PoplulateMaterialGrades(cmbWPMatDB.Text, cmbWPMatGrade)
+        ifRP.PopulateMaterialGrades(cmbWPMatDB.Text, cmbWPMatGrade)
     End Sub
 
     'Grade change event updates Fy, Fu values in MatWP class structure

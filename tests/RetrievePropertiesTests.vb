@@ -10,7 +10,7 @@ Public Class RetrievePropertiesTests
     <Fact>
     Public Sub MaterialGradesAndStrengthsComeFromTheServer()
         Dim grades As New ComboBox
-        Sql.PoplulateMaterialGrades("EN10025-4", grades)
+        Sql.PopulateMaterialGrades("EN10025-4", grades)
         Assert.Equal({"S275M", "S355M", "S460M"}, grades.Items.Cast(Of String)())
         Dim numeric = Sql.FetchMaterialProperties("EN10025-4", "S355M")
         Assert.Equal({470.0F, 355.0F}, {numeric.Fu, numeric.Fy})
@@ -23,7 +23,7 @@ Public Class RetrievePropertiesTests
     <Fact>
     Public Sub BoltGradesAndStrengthsComeFromTheServer()
         Dim grades As New ComboBox
-        Sql.PoplulateBoltsGrades("AISC360-16", grades)
+        Sql.PopulateBoltsGrades("AISC360-16", grades)
         Assert.Equal({"A307", "Group A-N", "Group B-N"}, grades.Items.Cast(Of String)())
         Dim bolt = Sql.FetchBoltsProperties("AISC360-16", "Group B-N")
         Assert.Equal({780.0F, 469.0F}, {bolt.Fnt, bolt.Fnv})
