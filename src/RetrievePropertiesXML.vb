@@ -23,11 +23,7 @@ Public Class RetrievePropertiesXML
 	''' combination with no table assigned still reaches the lookup with an empty table name.
 	''' </summary>
 	Public Function FetchIHSectionData(ByVal SecDatabase As String, ByVal SecType As String, ByVal SecProfile As String) As DataStructures.HProfile Implements IRetrieveProperties.FetchIHSectionData
-		Dim xmlBaseTable As String = ""
-		Dim xmlSubTable As String = ""
 		Dim DBTable As String = ""
-
-		FetchIHSectionData = New DataStructures.HProfile
 
 		Select Case (SecDatabase)
 			Case "Indian"
@@ -88,17 +84,11 @@ Public Class RetrievePropertiesXML
 
 		End Select
 
-		' Reassigning the return variable discards the instance created at the start of this
-		' function.
-		FetchIHSectionData = FetchProfileData(SecType, SecProfile, DBTable)
-
-		Return FetchIHSectionData
+		Return FetchProfileData(SecType, SecProfile, DBTable)
 
 	End Function
 
 	Public Sub PopulateProfiles(ByVal SecDatabase As String, ByVal SecType As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PopulateProfiles
-		Dim tempxmlTable As String = ""
-		Dim tempxmlSubTable As String = ""
 		Dim DBTable As String = ""
 
 		Select Case (SecDatabase)
@@ -106,46 +96,33 @@ Public Class RetrievePropertiesXML
 				DBTable = "[Indian]"
 				Select Case (SecType)
 					Case "LB Sections"
-						tempxmlSubTable = "LB"
 					Case "JB Sections"
-						tempxmlSubTable = "JB"
 					Case "MB Sections"
-						tempxmlSubTable = "MB"
 					Case "HB Sections"
-						tempxmlSubTable = "HB"
 					Case "WB Sections"
-						tempxmlSubTable = "WB"
 				End Select
 
 			Case "European"
 				Select Case (SecType)
 					Case "HD Sections"
 						DBTable = "[EU-HD]"
-						tempxmlSubTable = "HD"
 					Case "HE Sections"
 						DBTable = "[EU-HE]"
-						tempxmlSubTable = "HE"
 					Case "HL Sections"
 						DBTable = "[EU-HL]"
-						tempxmlSubTable = "HL"
 					Case "HP Sections"
 						DBTable = "[EU-HP]"
-						tempxmlSubTable = "HP"
 					Case "IPE Sections"
 						DBTable = "[EU-IPE]"
-						tempxmlSubTable = "IPE"
 					Case "IPN Sections"
 						DBTable = "[EU-IPN]"
-						tempxmlSubTable = "IPN"
 				End Select
 			Case "American"
 				Select Case (SecType)
 					Case "W Sections"
 						DBTable = "[US-W(M)]"
-						tempxmlSubTable = "W"
 					Case "HP Sections"
 						DBTable = "[US-HP(M)]"
-						tempxmlSubTable = "HP"
 					Case "S Sections", "M Sections"
 
 				End Select
@@ -154,13 +131,10 @@ Public Class RetrievePropertiesXML
 				Select Case (SecType)
 					Case "UB Sections"
 						DBTable = "[UK-UB]"
-						tempxmlSubTable = "UB"
 					Case "UC Sections"
 						DBTable = "[UK-UC]"
-						tempxmlSubTable = "UC"
 					Case "UBP Sections"
 						DBTable = "[UK-UBP]"
-						tempxmlSubTable = "UBP"
 				End Select
 
 			Case "Russian"
@@ -188,19 +162,18 @@ Public Class RetrievePropertiesXML
 			FetchProfileList(DBTable, CB)
 			If .Items.Count > 0 Then .SelectedIndex = 0
 		End With
-		DBTable = Nothing
 	End Sub
 
 	''' <summary>
 	''' Returns default values when no Designation matches SecProfile. The loop does not stop at
 	''' a match, so if a designation appears twice, the later node wins.
 	''' </summary>
-	Private Function FetchProfileData(ByVal SecType As String, ByVal SecProfile As String, ByVal DataTable As String) As DataStructures.HProfile
+	Private Function FetchProfileData(ByVal SecType As String, ByVal SecProfile As String, ByVal DBTable As String) As DataStructures.HProfile
 		FetchProfileData = New DataStructures.HProfile
 
-		xmlFName = CurDir & "\XMLDB\Sections\" & DataTable & ".cdt"
+		xmlFName = CurDir & "\XMLDB\Sections\" & DBTable & ".cdt"
 
-		If File.Exists(xmlFName) = True Then
+		If File.Exists(xmlFName) Then
 
 			Dim xmlDOC As New XmlDocument()
 			' With no resolver, loading fetches no external resources such as DTDs. A
@@ -215,7 +188,7 @@ Public Class RetrievePropertiesXML
 			For Each profileNode In nodes
 				' Every field read below must exist in a matching node. SelectSingleNode
 				' returns Nothing for a missing element, and reading InnerText on it throws.
-				If profileNode.SelectSingleNode("Designation").InnerText.ToString = SecProfile Then
+				If profileNode.SelectSingleNode("Designation").InnerText = SecProfile Then
 					FetchProfileData.Designation = profileNode.SelectSingleNode("Designation").InnerText
 					FetchProfileData.Mass = Convert.ToDouble(profileNode.SelectSingleNode("Mass").InnerText, Globalization.CultureInfo.InvariantCulture)
 					FetchProfileData.MassFPS = Convert.ToDouble(profileNode.SelectSingleNode("Mass-fps").InnerText, Globalization.CultureInfo.InvariantCulture)
@@ -235,11 +208,11 @@ Public Class RetrievePropertiesXML
 					If SecType = "IPN Sections" Then
 						FetchProfileData.r1 = Convert.ToSingle(profileNode.SelectSingleNode("r1").InnerText, Globalization.CultureInfo.InvariantCulture)
 						FetchProfileData.r2 = Convert.ToSingle(profileNode.SelectSingleNode("r2").InnerText, Globalization.CultureInfo.InvariantCulture)
-						FetchProfileData.r = Convert.ToSingle(0)
-						FetchProfileData.hi = Convert.ToSingle(0)
+						FetchProfileData.r = 0
+						FetchProfileData.hi = 0
 					Else
-						FetchProfileData.r1 = Convert.ToSingle(0)
-						FetchProfileData.r2 = Convert.ToSingle(0)
+						FetchProfileData.r1 = 0
+						FetchProfileData.r2 = 0
 						FetchProfileData.r = Convert.ToSingle(profileNode.SelectSingleNode("r").InnerText, Globalization.CultureInfo.InvariantCulture)
 						FetchProfileData.hi = Convert.ToSingle(profileNode.SelectSingleNode("hi").InnerText, Globalization.CultureInfo.InvariantCulture)
 					End If
@@ -268,8 +241,8 @@ Public Class RetrievePropertiesXML
 
 	End Function
 
-	Private Sub FetchProfileList(ByVal DataTable As String, ByVal CB As ComboBox)
-		xmlFName = CurDir & "\XMLDB\Sections\" & DataTable & ".cdt"
+	Private Sub FetchProfileList(ByVal DBTable As String, ByVal CB As ComboBox)
+		xmlFName = CurDir & "\XMLDB\Sections\" & DBTable & ".cdt"
 
 		If File.Exists(xmlFName) Then
 
@@ -281,7 +254,7 @@ Public Class RetrievePropertiesXML
 			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/SectionsTable/Profile")
 			For Each profileNode In nodes
 				With CB
-					.Items.Add(profileNode.SelectSingleNode("Designation").InnerText.ToString)
+					.Items.Add(profileNode.SelectSingleNode("Designation").InnerText)
 				End With
 			Next
 		Else
@@ -291,13 +264,7 @@ Public Class RetrievePropertiesXML
 	End Sub
 
 	Public Function FetchMaterialProperties(ByVal MaterialDB As String, ByVal MaterialGrade As String) As DataStructures.MaterialData Implements IRetrieveProperties.FetchMaterialProperties
-		Dim EuConvTempxmlTable As String = ""
-		Dim EuConvTempxmlSubTable As String = ""
-		Dim FeConvTempxmlTable As String = ""
-		Dim FeConvTempxmlSubTable As String = ""
 		Dim DBTable As String = ""
-
-		FetchMaterialProperties = New DataStructures.MaterialData
 
 		Select Case (MaterialDB)
 			Case "IS800-2007"
@@ -333,11 +300,11 @@ Public Class RetrievePropertiesXML
 	''' With no Classification match, Fu and Fy keep their defaults. With duplicate
 	''' classifications, the last matching node supplies the values.
 	''' </summary>
-	Private Function FetchMaterialData(ByVal MaterialGrade As String, ByVal DataTable As String) As DataStructures.MaterialData
+	Private Function FetchMaterialData(ByVal MaterialGrade As String, ByVal DBTable As String) As DataStructures.MaterialData
 		FetchMaterialData = New DataStructures.MaterialData
-		xmlFName = CurDir & "\XMLDB\Materials\" & DataTable & ".cdt"
+		xmlFName = CurDir & "\XMLDB\Materials\" & DBTable & ".cdt"
 
-		If File.Exists(xmlFName) = True Then
+		If File.Exists(xmlFName) Then
 
 			Dim xmlDOC As New XmlDocument()
 			xmlDOC.XmlResolver = Nothing
@@ -346,7 +313,7 @@ Public Class RetrievePropertiesXML
 			Dim materialNode As XmlNode
 			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/MaterialTable/Material")
 			For Each materialNode In nodes
-				If materialNode.SelectSingleNode("Classification").InnerText.ToString = MaterialGrade Then
+				If materialNode.SelectSingleNode("Classification").InnerText = MaterialGrade Then
 					FetchMaterialData.Fu = Convert.ToDouble(materialNode.SelectSingleNode("Fu").InnerText, Globalization.CultureInfo.InvariantCulture)
 					FetchMaterialData.Fy = Convert.ToDouble(materialNode.SelectSingleNode("Fy").InnerText, Globalization.CultureInfo.InvariantCulture)
 				End If
@@ -361,35 +328,34 @@ Public Class RetrievePropertiesXML
 
 
 	Public Sub PopulateMaterialGrades(ByVal MaterialDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PopulateMaterialGrades
-		Dim tempxmlTable As String = ""
-		Dim tempxmlSubTable As String = ""
+		Dim DBTable As String = ""
 
 		Select Case (MaterialDB)
 			Case "IS800-2007"
-				tempxmlTable = "[IS800-2007]"
+				DBTable = "[IS800-2007]"
 			Case "IS2062"
-				tempxmlTable = "[IS2062]"
+				DBTable = "[IS2062]"
 			Case "EN10025-2-T7"
-				tempxmlTable = "[EN10025-2-T7]"
+				DBTable = "[EN10025-2-T7]"
 			Case "EN10025-2-T8"
-				tempxmlTable = "[EN10025-2-T8]"
+				DBTable = "[EN10025-2-T8]"
 			Case "EN10025-3"
-				tempxmlTable = "[EN10025-3]"
+				DBTable = "[EN10025-3]"
 			Case "EN10025-4"
-				tempxmlTable = "[EN10025-4]"
+				DBTable = "[EN10025-4]"
 			Case "EN10025-5"
-				tempxmlTable = "[EN10025-5]"
+				DBTable = "[EN10025-5]"
 			Case "GBT1591-1994"
-				tempxmlTable = "[GBT1591-1994]"
+				DBTable = "[GBT1591-1994]"
 			Case "GBT1591-2008"
-				tempxmlTable = "[GBT1591-2008]"
+				DBTable = "[GBT1591-2008]"
 			Case "ASTM"
-				tempxmlTable = "[ASTM]"
+				DBTable = "[ASTM]"
 		End Select
 
 		With CB
 			.Items.Clear()
-			FetchMaterialGradesList(tempxmlTable, CB)
+			FetchMaterialGradesList(DBTable, CB)
 			' Setting SelectedIndex raises the ComboBox selection-changed event, so handlers
 			' run while the list is filled.
 			If .Items.Count > 0 Then .SelectedIndex = 0
@@ -397,8 +363,8 @@ Public Class RetrievePropertiesXML
 
 	End Sub
 
-	Private Sub FetchMaterialGradesList(ByVal DataTable As String, ByVal CB As ComboBox)
-		xmlFName = CurDir & "\XMLDB\Materials\" & DataTable & ".cdt"
+	Private Sub FetchMaterialGradesList(ByVal DBTable As String, ByVal CB As ComboBox)
+		xmlFName = CurDir & "\XMLDB\Materials\" & DBTable & ".cdt"
 
 		If File.Exists(xmlFName) Then
 
@@ -410,7 +376,7 @@ Public Class RetrievePropertiesXML
 			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/MaterialTable/Material")
 			For Each materialNode In nodes
 				With CB
-					.Items.Add(materialNode.SelectSingleNode("Classification").InnerText.ToString)
+					.Items.Add(materialNode.SelectSingleNode("Classification").InnerText)
 				End With
 			Next
 		Else
@@ -421,38 +387,25 @@ Public Class RetrievePropertiesXML
 
 
 	Public Function FetchBoltsProperties(ByVal BoltDB As String, ByVal BoltGrade As String) As DataStructures.BoltData Implements IRetrieveProperties.FetchBoltsProperties
-		Dim tempxmlTable As String = ""
-		Dim tempxmlSubTable1 As String = ""
-		Dim tempxmlSubTable2 As String = ""
 		Dim DBTable As String = ""
-
-		FetchBoltsProperties = New DataStructures.BoltData
 
 		Select Case (BoltDB)
 			Case "AISC360-05"
 				DBTable = "[AISC360-05]"
-				tempxmlSubTable1 = "Fnt"
-				tempxmlSubTable2 = "Fnv"
 			Case "AISC360-10"
 				DBTable = "[AISC360-10]"
-				tempxmlSubTable1 = "Fnt"
-				tempxmlSubTable2 = "Fnv"
 			Case "AISC360-16"
 				DBTable = "[AISC360-16]"
-				tempxmlSubTable1 = "Fnt"
-				tempxmlSubTable2 = "Fnv"
 		End Select
 
 		' BoltDB is passed on, not only the table name, because the fields read depend on the
 		' database name rather than on the file's contents.
-		FetchBoltsProperties = FetchBoltData(BoltDB, BoltGrade, DBTable)
-
-		Return FetchBoltsProperties
+		Return FetchBoltData(BoltDB, BoltGrade, DBTable)
 	End Function
 
-	Private Function FetchBoltData(ByVal BoltDB As String, ByVal BoltGrade As String, ByVal DataTable As String) As DataStructures.BoltData
+	Private Function FetchBoltData(ByVal BoltDB As String, ByVal BoltGrade As String, ByVal DBTable As String) As DataStructures.BoltData
 		FetchBoltData = New DataStructures.BoltData
-		xmlFName = CurDir & "\XMLDB\Bolts\" & DataTable & ".cdt"
+		xmlFName = CurDir & "\XMLDB\Bolts\" & DBTable & ".cdt"
 
 		If File.Exists(xmlFName) Then
 
@@ -463,7 +416,7 @@ Public Class RetrievePropertiesXML
 			Dim boltNode As XmlNode
 			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/BoltGradesTable/BoltGrade")
 			For Each boltNode In nodes
-				If boltNode.SelectSingleNode("Classification").InnerText.ToString = BoltGrade Then
+				If boltNode.SelectSingleNode("Classification").InnerText = BoltGrade Then
 					' The AISC names read Fnt and Fnv. Any other name reads Fu and Fy instead,
 					' leaving Fnt and Fnv at their defaults.
 					Select Case (BoltDB)
@@ -485,28 +438,27 @@ Public Class RetrievePropertiesXML
 
 
 	Public Sub PopulateBoltsGrades(ByVal BoltDB As String, ByVal CB As ComboBox) Implements IRetrieveProperties.PopulateBoltsGrades
-		Dim tempxmlTable As String = ""
-		Dim tempxmlSubTable As String = ""
+		Dim DBTable As String = ""
 
 		Select Case (BoltDB)
 			Case "AISC360-05"
-				tempxmlTable = "[AISC360-05]"
+				DBTable = "[AISC360-05]"
 			Case "AISC360-10"
-				tempxmlTable = "[AISC360-10]"
+				DBTable = "[AISC360-10]"
 			Case "AISC360-16"
-				tempxmlTable = "[AISC360-16]"
+				DBTable = "[AISC360-16]"
 		End Select
 
 		With CB
 			.Items.Clear()
-			FetchBoltGradesList(tempxmlTable, CB)
+			FetchBoltGradesList(DBTable, CB)
 			If .Items.Count > 0 Then .SelectedIndex = 0
 		End With
 
 	End Sub
 
-	Private Sub FetchBoltGradesList(ByVal DataTable As String, ByVal CB As ComboBox)
-		xmlFName = CurDir & "\XMLDB\Bolts\" & DataTable & ".cdt"
+	Private Sub FetchBoltGradesList(ByVal DBTable As String, ByVal CB As ComboBox)
+		xmlFName = CurDir & "\XMLDB\Bolts\" & DBTable & ".cdt"
 
 		If File.Exists(xmlFName) Then
 
@@ -518,7 +470,7 @@ Public Class RetrievePropertiesXML
 			Dim nodes As XmlNodeList = xmlDOC.DocumentElement.SelectNodes("/BoltGradesTable/BoltGrade")
 			For Each boltNode In nodes
 				With CB
-					.Items.Add(boltNode.SelectSingleNode("Classification").InnerText.ToString)
+					.Items.Add(boltNode.SelectSingleNode("Classification").InnerText)
 				End With
 			Next
 		Else
