@@ -12,7 +12,7 @@ Public Class RetrieveProperties
         SQL = New SQLDB2LocalDB
         Dim query As String = ""
         Dim SectionData As HProfile = Nothing
-        Dim AdditionalInfo As String = ""
+        Dim RadiusColumns As String = ""
         TableName = ""
         Select Case SecDatabase
             Case "Indian"
@@ -67,13 +67,13 @@ Public Class RetrieveProperties
         ' Only the IPN table carries the two radii r1 and r2. Every other table has a single r,
         ' and the column list must match.
         If SecType = "IPN Sections" Then
-            AdditionalInfo = " r1, r2,"
+            RadiusColumns = " r1, r2,"
         Else
-            AdditionalInfo = " r,"
+            RadiusColumns = " r,"
         End If
         ' Single quotes in the designation are doubled so the SQL string literal stays closed.
         ' Rows(0) below needs the designation to exist in the table.
-        query = "SELECT Designation, A, h, bf, tf, tw, d," + AdditionalInfo + " Iy, Iz, Wely, Welz, Wply, Wplz FROM " + TableName + " WHERE Designation = '" + Replace(SecProfile, "'", "''") + "';"
+        query = "SELECT Designation, A, h, bf, tf, tw, d," + RadiusColumns + " Iy, Iz, Wely, Welz, Wply, Wplz FROM " + TableName + " WHERE Designation = '" + Replace(SecProfile, "'", "''") + "';"
         SQL.ExecQuery(query)
         ' On a query failure the value is returned as initialised, with no field read from the
         ' database.
@@ -352,8 +352,7 @@ Public Class RetrieveProperties
 
         ' The AISC standards fill Fnt and Fnv. Any other BoltDB value would fill Fu and Fy from
         ' the same two columns.
-        Dim Switch As String = BoltDB
-        Select Case Switch
+        Select Case BoltDB
             Case "AISC360-05", "AISC360-10", "AISC360-16"
                 BoltProps.Fnt = SQL.DBDT.Rows(0).Item(fu)
                 BoltProps.Fnv = SQL.DBDT.Rows(0).Item(fy)

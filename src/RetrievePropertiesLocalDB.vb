@@ -39,7 +39,7 @@ Public Class RetrievePropertiesLocalDB
         ' from DBLoc.
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\SectionsDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""
-        Dim SelColoumns As String = ""
+        Dim RadiusColumns As String = ""
         Dim SectionProperties As New DataStructures.HProfile
         TableName = ""
 
@@ -123,14 +123,14 @@ Public Class RetrievePropertiesLocalDB
         ' IPN profiles have two radii, r1 and r2, instead of r. The column list built here must
         ' agree with the fields read after the query.
         If SecType = "IPN Sections" Then
-            SelColoumns = " r1, r2,"
+            RadiusColumns = " r1, r2,"
         Else
-            SelColoumns = " r,"
+            RadiusColumns = " r,"
         End If
 
         ' Doubling single quotes keeps a designation that contains an apostrophe inside the SQL
         ' string literal. TableName is inserted as is and carries its own brackets.
-        Query = "SELECT Designation, A, h, bf, tf, tw, d," & SelColoumns & " Iy, Iz, Wely, Welz, Wply, Wplz FROM " & TableName & " WHERE Designation = '" & Replace(SecProfile, "'", "''") & "';"
+        Query = "SELECT Designation, A, h, bf, tf, tw, d," & RadiusColumns & " Iy, Iz, Wely, Welz, Wply, Wplz FROM " & TableName & " WHERE Designation = '" & Replace(SecProfile, "'", "''") & "';"
 
         SQL.ExecQuery(Query)
         ' If the query fails, the default profile created above is returned with nothing filled
@@ -188,7 +188,7 @@ Public Class RetrievePropertiesLocalDB
 
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\SectionsDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""
-        Dim FetchColoumn As String = ""
+        Dim condition As String = ""
         TableName = ""
 
         Select Case SecDatabase
@@ -196,64 +196,64 @@ Public Class RetrievePropertiesLocalDB
                 TableName = "[Indian]"
                 Select Case SecType
                     Case "LB Sections"
-                        FetchColoumn = "LB"
+                        condition = "LB"
                     Case "JB Sections"
-                        FetchColoumn = "JB"
+                        condition = "JB"
                     Case "MB Sections"
-                        FetchColoumn = "MB"
+                        condition = "MB"
                     Case "HB Sections"
-                        FetchColoumn = "HB"
+                        condition = "HB"
                     Case "WB Sections"
-                        FetchColoumn = "WB"
+                        condition = "WB"
                 End Select
 
             Case "European"
                 Select Case SecType
                     Case "HD Sections"
                         TableName = "[EU-HD]"
-                        FetchColoumn = "HD"
+                        condition = "HD"
                     Case "HE Sections"
                         TableName = "[EU-HEHL]"
-                        FetchColoumn = "HE"
+                        condition = "HE"
                     Case "HL Sections"
                         TableName = "[EU-HEHL]"
-                        FetchColoumn = "HL"
+                        condition = "HL"
                     Case "HP Sections"
                         TableName = "[EU-HP]"
-                        FetchColoumn = "HP"
+                        condition = "HP"
                     Case "IPE Sections"
                         TableName = "[EU-IPE]"
-                        FetchColoumn = "IPE"
+                        condition = "IPE"
                     Case "IPN Sections"
                         TableName = "[EU-IPN]"
-                        FetchColoumn = "IPN"
+                        condition = "IPN"
                 End Select
 
             Case "American"
                 Select Case SecType
                     Case "W Sections"
                         TableName = "[US-W(M)]"
-                        FetchColoumn = "W"
+                        condition = "W"
                     Case "M Sections"
 
                     Case "S Sections"
 
                     Case "HP Sections"
                         TableName = "[US-HP(M)]"
-                        FetchColoumn = "HP"
+                        condition = "HP"
                 End Select
 
             Case "British"
                 Select Case SecType
                     Case "UB Sections"
                         TableName = "[UK-UB]"
-                        FetchColoumn = "UB"
+                        condition = "UB"
                     Case "UC Sections"
                         TableName = "[UK-UC]"
-                        FetchColoumn = "UC"
+                        condition = "UC"
                     Case "UBP Sections"
                         TableName = "[UK-UBP]"
-                        FetchColoumn = "UBP"
+                        condition = "UBP"
                 End Select
 
             Case "Russian"
@@ -276,10 +276,10 @@ Public Class RetrievePropertiesLocalDB
 
         End Select
 
-        ' FetchColoumn is a substring pattern, not a column name. It keeps only designations that
+        ' condition is a substring pattern. It keeps only designations that
         ' contain the family letters, which is what separates HE from HL rows in the shared
         ' [EU-HEHL] table and the families in the single [Indian] table.
-        Query = "SELECT Designation FROM " & TableName & " WHERE Designation LIKE '%" & FetchColoumn & "%';"
+        Query = "SELECT Designation FROM " & TableName & " WHERE Designation LIKE '%" & condition & "%';"
 
         SQL.ExecQuery(Query)
         If SQL.HasException(True) Then Exit Sub
@@ -313,9 +313,8 @@ Public Class RetrievePropertiesLocalDB
 
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\MaterialsDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""
-        Dim FetchUcoloumn As String = ""
-        Dim FetchFycoloumn As String = ""
-        Dim FetchYScoloumn As String = ""
+        Dim FuColumn As String = ""
+        Dim FyColumn As String = ""
         Dim MaterialProperties As New DataStructures.MaterialData
         ' Clearing TableName means an unrecognised MaterialDB produces a query with no table name,
         ' not a query on the previous table.
@@ -324,62 +323,62 @@ Public Class RetrievePropertiesLocalDB
         Select Case MaterialDB
             Case "IS800-2007"
                 TableName = "[IS800-2007]"
-                FetchUcoloumn = "Fu"
+                FuColumn = "Fu"
                 ' IS grades read the Fu and Fy20- columns, while the EN and GB/T tables use
                 ' thickness-banded columns such as Fu3- or Fy16-.
-                FetchFycoloumn = "Fy20-"
+                FyColumn = "Fy20-"
 
             Case "IS2062"
                 TableName = "[IS2062]"
-                FetchUcoloumn = "Fu"
-                FetchFycoloumn = "Fy20-"
+                FuColumn = "Fu"
+                FyColumn = "Fy20-"
 
             Case "EN10025-2-T7"
                 TableName = "[EN10025-2-T7]"
-                FetchUcoloumn = "Fu3-"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu3-"
+                FyColumn = "Fy16-"
 
             Case "EN10025-2-T8"
                 TableName = "[EN10025-2-T8]"
-                FetchUcoloumn = "Fu3-"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu3-"
+                FyColumn = "Fy16-"
 
             Case "EN10025-3"
                 TableName = "[EN10025-3]"
-                FetchUcoloumn = "Fu100-"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu100-"
+                FyColumn = "Fy16-"
 
             Case "EN10025-4"
                 TableName = "[EN10025-4]"
-                FetchUcoloumn = "Fu40-"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu40-"
+                FyColumn = "Fy16-"
 
             Case "EN10025-5"
                 TableName = "[EN10025-5]"
-                FetchUcoloumn = "Fu3-"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu3-"
+                FyColumn = "Fy16-"
 
             Case "GBT1591-1994"
                 TableName = "[GBT1591-1994]"
-                FetchUcoloumn = "Fu"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu"
+                FyColumn = "Fy16-"
 
             Case "GBT1591-2008"
                 TableName = "[GBT1591-2008]"
-                FetchUcoloumn = "Fu40-"
-                FetchFycoloumn = "Fy16-"
+                FuColumn = "Fu40-"
+                FyColumn = "Fy16-"
 
             Case "ASTM"
                 TableName = "[ASTM]"
-                FetchUcoloumn = "Fu"
+                FuColumn = "Fu"
                 ' ASTM grades have single Fu and Fy columns, without a thickness band.
-                FetchFycoloumn = "Fy"
+                FyColumn = "Fy"
 
         End Select
 
         ' The column names contain a hyphen, such as Fy16-, so they must stay in square brackets
         ' in the SQL.
-        Query = "SELECT [Classification], [" & FetchUcoloumn & "], [" & FetchFycoloumn & "] FROM " & TableName & " WHERE [Classification] = '" & Replace(MaterialGrade, "'", "''") & "';"
+        Query = "SELECT [Classification], [" & FuColumn & "], [" & FyColumn & "] FROM " & TableName & " WHERE [Classification] = '" & Replace(MaterialGrade, "'", "''") & "';"
 
         SQL.ExecQuery(Query)
         ' If the query fails, the MaterialData created above is returned unfilled.
@@ -387,18 +386,18 @@ Public Class RetrievePropertiesLocalDB
 
         ' A strength stored as text sets the numeric value to 0 and keeps the text in strFu or
         ' strFy. A zero Fu or Fy therefore means the string field holds the value.
-        If IsNumeric((SQL.DBDT.Rows(0)(FetchUcoloumn))) Then
-            MaterialProperties.Fu = SQL.DBDT.Rows(0)(FetchUcoloumn)
+        If IsNumeric((SQL.DBDT.Rows(0)(FuColumn))) Then
+            MaterialProperties.Fu = SQL.DBDT.Rows(0)(FuColumn)
         Else
             MaterialProperties.Fu = 0
-            MaterialProperties.strFu = SQL.DBDT.Rows(0)(FetchUcoloumn)
+            MaterialProperties.strFu = SQL.DBDT.Rows(0)(FuColumn)
         End If
 
-        If IsNumeric((SQL.DBDT.Rows(0)(FetchFycoloumn))) Then
-            MaterialProperties.Fy = SQL.DBDT.Rows(0)(FetchFycoloumn)
+        If IsNumeric((SQL.DBDT.Rows(0)(FyColumn))) Then
+            MaterialProperties.Fy = SQL.DBDT.Rows(0)(FyColumn)
         Else
             MaterialProperties.Fy = 0
-            MaterialProperties.strFy = SQL.DBDT.Rows(0)(FetchFycoloumn)
+            MaterialProperties.strFy = SQL.DBDT.Rows(0)(FyColumn)
         End If
 
         Return MaterialProperties
@@ -472,44 +471,43 @@ Public Class RetrievePropertiesLocalDB
         ' Bolt strengths come from BoltDB.mdf, a separate file from the steel materials database.
         SQL = New SQLDB2LocalDB("Data Source=(LocalDB)\v11.0; AttachDbFilename=" & DBLoc & "\BoltDB.mdf;Integrated Security=True; Connect Timeout=30")
         Dim Query As String = ""
-        Dim FetchUcoloumn As String = ""
-        Dim FetchFycoloumn As String = ""
-        Dim FetchYScoloumn As String = ""
+        Dim FuColumn As String = ""
+        Dim FyColumn As String = ""
         Dim BoltProperties As New DataStructures.BoltData
         TableName = ""
 
         Select Case BoltDB
             Case "AISC360-05"
                 TableName = "[AISC360-05]"
-                FetchUcoloumn = "Fnt"
-                FetchFycoloumn = "Fnv"
+                FuColumn = "Fnt"
+                FyColumn = "Fnv"
 
             Case "AISC360-10"
                 TableName = "[AISC360-10]"
-                FetchUcoloumn = "Fnt"
-                FetchFycoloumn = "Fnv"
+                FuColumn = "Fnt"
+                FyColumn = "Fnv"
 
             Case "AISC360-16"
                 TableName = "[AISC360-16]"
-                FetchUcoloumn = "Fnt"
-                FetchFycoloumn = "Fnv"
+                FuColumn = "Fnt"
+                FyColumn = "Fnv"
 
         End Select
 
-        Query = "SELECT [Classification], [" & FetchUcoloumn & "], [" & FetchFycoloumn & "] FROM " & TableName & " WHERE [Classification] = '" & Replace(BoltGrade, "'", "''") & "';"
+        Query = "SELECT [Classification], [" & FuColumn & "], [" & FyColumn & "] FROM " & TableName & " WHERE [Classification] = '" & Replace(BoltGrade, "'", "''") & "';"
 
         SQL.ExecQuery(Query)
         If SQL.HasException(True) Then Return BoltProperties
 
-        ' For these bolt codes, FetchUcoloumn holds the tension column (Fnt) and FetchFycoloumn
+        ' For these bolt codes, FuColumn holds the tension column (Fnt) and FyColumn
         ' the shear column (Fnv).
         Select Case BoltDB
             Case "AISC360-05", "AISC360-10", "AISC360-16"
-                BoltProperties.Fnt = SQL.DBDT.Rows(0)(FetchUcoloumn)
-                BoltProperties.Fnv = SQL.DBDT.Rows(0)(FetchFycoloumn)
+                BoltProperties.Fnt = SQL.DBDT.Rows(0)(FuColumn)
+                BoltProperties.Fnv = SQL.DBDT.Rows(0)(FyColumn)
             Case Else
-                BoltProperties.Fu = SQL.DBDT.Rows(0)(FetchUcoloumn)
-                BoltProperties.Fy = SQL.DBDT.Rows(0)(FetchFycoloumn)
+                BoltProperties.Fu = SQL.DBDT.Rows(0)(FuColumn)
+                BoltProperties.Fy = SQL.DBDT.Rows(0)(FyColumn)
         End Select
 
         Return BoltProperties
