@@ -185,12 +185,10 @@ Partial Public Class frmSplice
         txtOFPLSLength.KeyPress,
         txtInputValue.KeyPress, txtOutputValue.KeyPress
 
-        Dim Result As Object
-        Result = Char.IsDigit(e.KeyChar)
         ' Lets through digits, backspace, and a "." only while the text has none. Everything else,
         ' "-" included, is dropped, so negatives cannot be typed. A lone "." can still be entered,
         ' and ValidateOnLeave rejects it.
-        If Not (Result Or (e.KeyChar = "." And Not sender.Text.Contains(".")) Or e.KeyChar = ControlChars.Back) Then e.Handled = True
+        If Not (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "." And Not sender.Text.Contains(".")) Or e.KeyChar = ControlChars.Back) Then e.Handled = True
     End Sub
 
     Private Sub SelectAllOnEnter(sender As Object, e As EventArgs) Handles _
@@ -336,7 +334,7 @@ Partial Public Class frmSplice
     ''' </summary>
     Private Sub FetchInputValue()
         With cmbInputUnits
-            txtInputValue.Text = Format(CDbl(txtLSOverallDepth.Text), "N2") + " " + UnitsCoverter.FetchLengthConversionData(.SelectedIndex).uLength.ToString
+            txtInputValue.Text = Format(CDbl(txtLSOverallDepth.Text), "N2") + " " + UnitsCoverter.FetchLengthConversionData(.SelectedIndex).uLength
         End With
     End Sub
 
@@ -350,23 +348,23 @@ Partial Public Class frmSplice
     End Sub
 
     Private Sub FetchOutputValue()
-        Dim outputDepth As Double
         Dim inputDepth As Double
+        Dim ufInputLength As Double
         Dim resultDepth As Double
         Dim uLength As String
         Dim ufLength As Double
         With UnitsCoverter.FetchLengthConversionData(cmbOutputUnits.SelectedIndex)
-            uLength = .uLength.ToString
+            uLength = .uLength
             ufLength = .ufLength
         End With
-        inputDepth = UnitsCoverter.FetchLengthConversionData(cmbInputUnits.SelectedIndex).ufLength
+        ufInputLength = UnitsCoverter.FetchLengthConversionData(cmbInputUnits.SelectedIndex).ufLength
         ' Raw depth, taken to be in the input unit.
-        outputDepth = CDbl(txtLSOverallDepth.Text)
+        inputDepth = CDbl(txtLSOverallDepth.Text)
         ' Converts through both factors: depth / input factor * output factor. Example: depth 10,
         ' input factor 2 and output factor 5 give 25. A zero input factor gives Infinity or NaN,
         ' not an exception.
-        resultDepth = outputDepth / inputDepth * ufLength
-        txtOutputValue.Text = (Format((resultDepth), "N2") + " " + uLength).ToString
+        resultDepth = inputDepth / ufInputLength * ufLength
+        txtOutputValue.Text = Format(resultDepth, "N2") + " " + uLength
     End Sub
 
 #End Region
