@@ -303,7 +303,7 @@ Public Class UnitsCoverter
                 Case DataStructures.ForceUnit.KiloPound
                     .uForce = ForceUnits.kilopound
                     .ufForce = lbPerN / 1000
-                Case DataStructures.ForceUnit.KiloGram
+                Case DataStructures.ForceUnit.Kilogram
                     .uForce = ForceUnits.kilogram
                     .ufForce = 1 / g
             End Select
