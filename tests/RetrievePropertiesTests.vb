@@ -1,6 +1,6 @@
 ''' <summary>
-''' RetrieveProperties on the SQL Server stand-in (jobs 11 and 12), as a caller uses it: each
-''' failed query ends in HasException's message and an unfilled result.
+''' RetrieveProperties on the SQL Server stand-in, and the LocalDB back end, as a caller uses
+''' them: each failed query ends in HasException's message and an unfilled result.
 ''' </summary>
 Public Class RetrievePropertiesTests
     Implements IClassFixture(Of SqlServerStandIn)

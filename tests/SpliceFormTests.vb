@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs 2 to 9 through the splice form as the main window opens it, on the XML tables that ship
-''' with the program, then the rules they rest on.
+''' The splice form's sections, materials, plates, bolts and units, as the main window opens it,
+''' on the XML tables that ship with the program, then the rules they rest on.
 ''' </summary>
 Public Class SpliceFormTests
 
